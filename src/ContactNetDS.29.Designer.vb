@@ -1,0 +1,716 @@
+Option Strict Off
+Option Explicit On
+
+Namespace ContactNet
+Partial Public Class ContactNetDS
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class DocumentoDDataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnNumeroDocumentoT = MyBase.Columns("NumeroDocumentoT")
+            Me.columnRiga = MyBase.Columns("Riga")
+            Me.columnNumeroTOrigine = MyBase.Columns("NumeroTOrigine")
+            Me.columnRigaOrigine = MyBase.Columns("RigaOrigine")
+            Me.columnTipoOrigine = MyBase.Columns("TipoOrigine")
+            Me.columnTipoRiga = MyBase.Columns("TipoRiga")
+            Me.columnStatoRiga = MyBase.Columns("StatoRiga")
+            Me.columnStatoEvasione = MyBase.Columns("StatoEvasione")
+            Me.columnSequenza = MyBase.Columns("Sequenza")
+            Me.columnCodiceArticolo = MyBase.Columns("CodiceArticolo")
+            Me.columnBarcodeArticolo = MyBase.Columns("BarcodeArticolo")
+            Me.columnLineaArticolo = MyBase.Columns("LineaArticolo")
+            Me.columnDescrizioneArticolo = MyBase.Columns("DescrizioneArticolo")
+            Me.columnDescrizione_manuale = MyBase.Columns("Descrizione_manuale")
+            Me.columnDataConsegna = MyBase.Columns("DataConsegna")
+            Me.columnProvvigione = MyBase.Columns("Provvigione")
+            Me.columnCodiceSconto1 = MyBase.Columns("CodiceSconto1")
+            Me.columnSconto1 = MyBase.Columns("Sconto1")
+            Me.columnCodiceSconto2 = MyBase.Columns("CodiceSconto2")
+            Me.columnSconto2 = MyBase.Columns("Sconto2")
+            Me.columnCodiceSconto3 = MyBase.Columns("CodiceSconto3")
+            Me.columnSconto3 = MyBase.Columns("Sconto3")
+            Me.columnCodiceSconto4 = MyBase.Columns("CodiceSconto4")
+            Me.columnSconto4 = MyBase.Columns("Sconto4")
+            Me.columnPrezzoListino = MyBase.Columns("PrezzoListino")
+            Me.columnPrezzo = MyBase.Columns("Prezzo")
+            Me.columnQta = MyBase.Columns("Qta")
+            Me.columnValoreLordo = MyBase.Columns("ValoreLordo")
+            Me.columnValoreNetto = MyBase.Columns("ValoreNetto")
+            Me.columnTipoPrz = MyBase.Columns("TipoPrz")
+            Me.columnModificato = MyBase.Columns("Modificato")
+            Me.columnQtaEvasa = MyBase.Columns("QtaEvasa")
+            Me.columnGroupIns = MyBase.Columns("GroupIns")
+            Me.columnUserIns = MyBase.Columns("UserIns")
+            Me.columnDtaIns = MyBase.Columns("DtaIns")
+            Me.columnGroupMod = MyBase.Columns("GroupMod")
+            Me.columnUserMod = MyBase.Columns("UserMod")
+            Me.columnDtaMod = MyBase.Columns("DtaMod")
+            Me.columnQtaFattura = MyBase.Columns("QtaFattura")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columnNumeroDocumentoT = New Global.System.Data.DataColumn("NumeroDocumentoT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumeroDocumentoT)
+            Me.columnRiga = New Global.System.Data.DataColumn("Riga", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRiga)
+            Me.columnNumeroTOrigine = New Global.System.Data.DataColumn("NumeroTOrigine", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumeroTOrigine)
+            Me.columnRigaOrigine = New Global.System.Data.DataColumn("RigaOrigine", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRigaOrigine)
+            Me.columnTipoOrigine = New Global.System.Data.DataColumn("TipoOrigine", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipoOrigine)
+            Me.columnTipoRiga = New Global.System.Data.DataColumn("TipoRiga", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipoRiga)
+            Me.columnStatoRiga = New Global.System.Data.DataColumn("StatoRiga", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatoRiga)
+            Me.columnStatoEvasione = New Global.System.Data.DataColumn("StatoEvasione", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatoEvasione)
+            Me.columnSequenza = New Global.System.Data.DataColumn("Sequenza", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSequenza)
+            Me.columnCodiceArticolo = New Global.System.Data.DataColumn("CodiceArticolo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodiceArticolo)
+            Me.columnBarcodeArticolo = New Global.System.Data.DataColumn("BarcodeArticolo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBarcodeArticolo)
+            Me.columnLineaArticolo = New Global.System.Data.DataColumn("LineaArticolo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLineaArticolo)
+            Me.columnDescrizioneArticolo = New Global.System.Data.DataColumn("DescrizioneArticolo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescrizioneArticolo)
+            Me.columnDescrizione_manuale = New Global.System.Data.DataColumn("Descrizione_manuale", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescrizione_manuale)
+            Me.columnDataConsegna = New Global.System.Data.DataColumn("DataConsegna", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDataConsegna)
+            Me.columnProvvigione = New Global.System.Data.DataColumn("Provvigione", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProvvigione)
+            Me.columnCodiceSconto1 = New Global.System.Data.DataColumn("CodiceSconto1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodiceSconto1)
+            Me.columnSconto1 = New Global.System.Data.DataColumn("Sconto1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSconto1)
+            Me.columnCodiceSconto2 = New Global.System.Data.DataColumn("CodiceSconto2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodiceSconto2)
+            Me.columnSconto2 = New Global.System.Data.DataColumn("Sconto2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSconto2)
+            Me.columnCodiceSconto3 = New Global.System.Data.DataColumn("CodiceSconto3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodiceSconto3)
+            Me.columnSconto3 = New Global.System.Data.DataColumn("Sconto3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSconto3)
+            Me.columnCodiceSconto4 = New Global.System.Data.DataColumn("CodiceSconto4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodiceSconto4)
+            Me.columnSconto4 = New Global.System.Data.DataColumn("Sconto4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSconto4)
+            Me.columnPrezzoListino = New Global.System.Data.DataColumn("PrezzoListino", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrezzoListino)
+            Me.columnPrezzo = New Global.System.Data.DataColumn("Prezzo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrezzo)
+            Me.columnQta = New Global.System.Data.DataColumn("Qta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQta)
+            Me.columnValoreLordo = New Global.System.Data.DataColumn("ValoreLordo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValoreLordo)
+            Me.columnValoreNetto = New Global.System.Data.DataColumn("ValoreNetto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValoreNetto)
+            Me.columnTipoPrz = New Global.System.Data.DataColumn("TipoPrz", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipoPrz)
+            Me.columnModificato = New Global.System.Data.DataColumn("Modificato", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnModificato)
+            Me.columnQtaEvasa = New Global.System.Data.DataColumn("QtaEvasa", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQtaEvasa)
+            Me.columnGroupIns = New Global.System.Data.DataColumn("GroupIns", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGroupIns)
+            Me.columnUserIns = New Global.System.Data.DataColumn("UserIns", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserIns)
+            Me.columnDtaIns = New Global.System.Data.DataColumn("DtaIns", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDtaIns)
+            Me.columnGroupMod = New Global.System.Data.DataColumn("GroupMod", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGroupMod)
+            Me.columnUserMod = New Global.System.Data.DataColumn("UserMod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserMod)
+            Me.columnDtaMod = New Global.System.Data.DataColumn("DtaMod", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDtaMod)
+            Me.columnQtaFattura = New Global.System.Data.DataColumn("QtaFattura", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQtaFattura)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNumeroDocumentoT, Me.columnRiga}, true))
+            Me.columnID.AllowDBNull = false
+            Me.columnNumeroDocumentoT.AllowDBNull = false
+            Me.columnNumeroDocumentoT.MaxLength = 50
+            Me.columnRiga.AllowDBNull = false
+            Me.columnNumeroTOrigine.MaxLength = 50
+            Me.columnTipoOrigine.MaxLength = 50
+            Me.columnTipoRiga.MaxLength = 50
+            Me.columnStatoRiga.MaxLength = 50
+            Me.columnStatoEvasione.MaxLength = 50
+            Me.columnCodiceArticolo.MaxLength = 50
+            Me.columnBarcodeArticolo.MaxLength = 50
+            Me.columnLineaArticolo.MaxLength = 50
+            Me.columnDescrizioneArticolo.MaxLength = 1073741823
+            Me.columnDescrizione_manuale.MaxLength = 255
+            Me.columnCodiceSconto1.MaxLength = 50
+            Me.columnCodiceSconto2.MaxLength = 50
+            Me.columnCodiceSconto3.MaxLength = 50
+            Me.columnCodiceSconto4.MaxLength = 50
+            Me.columnTipoPrz.MaxLength = 50
+            Me.columnModificato.MaxLength = 50
+            Me.columnGroupIns.AllowDBNull = false
+            Me.columnUserIns.AllowDBNull = false
+            Me.columnUserIns.MaxLength = 50
+            Me.columnDtaIns.AllowDBNull = false
+            Me.columnUserMod.MaxLength = 50
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewDocumentoDRow() As DocumentoDRow
+            Return CType(Me.NewRow,DocumentoDRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DocumentoDRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DocumentoDRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent DocumentoDRowChanged(Me, New DocumentoDRowChangeEvent(CType(e.Row,DocumentoDRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent DocumentoDRowChanging(Me, New DocumentoDRowChangeEvent(CType(e.Row,DocumentoDRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent DocumentoDRowDeleted(Me, New DocumentoDRowChangeEvent(CType(e.Row,DocumentoDRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent DocumentoDRowDeleting(Me, New DocumentoDRowChangeEvent(CType(e.Row,DocumentoDRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveDocumentoDRow(ByVal row As DocumentoDRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ContactNetDS = New ContactNetDS()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "DocumentoDDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class DocumentoD_TagliaColoreDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private columnIDRif As Global.System.Data.DataColumn
+        
+        Private columnNumeroDocumentoT As Global.System.Data.DataColumn
+        
+        Private columnRiga As Global.System.Data.DataColumn
+        
+        Private columnSequenza As Global.System.Data.DataColumn
+        
+        Private columnColore As Global.System.Data.DataColumn
+        
+        Private columnDataConsegna As Global.System.Data.DataColumn
+        
+        Private columnMoltiplicatore As Global.System.Data.DataColumn
+        
+        Private columnQta As Global.System.Data.DataColumn
+        
+        Private columnValoreLordo As Global.System.Data.DataColumn
+        
+        Private columnValoreNetto As Global.System.Data.DataColumn
+        
+        Private columnQtaFascia1 As Global.System.Data.DataColumn
+        
+        Private columnQtaFascia2 As Global.System.Data.DataColumn
+        
+        Private columnQtaFascia3 As Global.System.Data.DataColumn
+        
+        Private columnTaglieArticolo As Global.System.Data.DataColumn
+        
+        Private columnTagliaMinArticolo As Global.System.Data.DataColumn
+        
+        Private columnTagliaMaxArticolo As Global.System.Data.DataColumn
+        
+        Private columnTagliaMaxPrezzo1Articolo As Global.System.Data.DataColumn
+        
+        Private columnTagliaMaxPrezzo2Articolo As Global.System.Data.DataColumn
+        
+        Private columnTagliaMaxPrezzo3Articolo As Global.System.Data.DataColumn
+        
+        Private columnPrezzoFascia1 As Global.System.Data.DataColumn
+        
+        Private columnPrezzoFascia2 As Global.System.Data.DataColumn
+        
+        Private columnPrezzoFascia3 As Global.System.Data.DataColumn
+        
+        Private columnQta1 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo1 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa1 As Global.System.Data.DataColumn
+        
+        Private columnQta2 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo2 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa2 As Global.System.Data.DataColumn
+        
+        Private columnQta3 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo3 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa3 As Global.System.Data.DataColumn
+        
+        Private columnQta4 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo4 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa4 As Global.System.Data.DataColumn
+        
+        Private columnQta5 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo5 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa5 As Global.System.Data.DataColumn
+        
+        Private columnQta6 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo6 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa6 As Global.System.Data.DataColumn
+        
+        Private columnQta7 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo7 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa7 As Global.System.Data.DataColumn
+        
+        Private columnQta8 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo8 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa8 As Global.System.Data.DataColumn
+        
+        Private columnQta9 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo9 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa9 As Global.System.Data.DataColumn
+        
+        Private columnQta10 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo10 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa10 As Global.System.Data.DataColumn
+        
+        Private columnQta11 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo11 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa11 As Global.System.Data.DataColumn
+        
+        Private columnQta12 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo12 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa12 As Global.System.Data.DataColumn
+        
+        Private columnQta13 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo13 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa13 As Global.System.Data.DataColumn
+        
+        Private columnQta14 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo14 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa14 As Global.System.Data.DataColumn
+        
+        Private columnQta15 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo15 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa15 As Global.System.Data.DataColumn
+        
+        Private columnQta16 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo16 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa16 As Global.System.Data.DataColumn
+        
+        Private columnQta17 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo17 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa17 As Global.System.Data.DataColumn
+        
+        Private columnQta18 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo18 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa18 As Global.System.Data.DataColumn
+        
+        Private columnQta19 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo19 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa19 As Global.System.Data.DataColumn
+        
+        Private columnQta20 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo20 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa20 As Global.System.Data.DataColumn
+        
+        Private columnQta21 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo21 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa21 As Global.System.Data.DataColumn
+        
+        Private columnQta22 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo22 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa22 As Global.System.Data.DataColumn
+        
+        Private columnQta23 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo23 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa23 As Global.System.Data.DataColumn
+        
+        Private columnQta24 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo24 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa24 As Global.System.Data.DataColumn
+        
+        Private columnQta25 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo25 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa25 As Global.System.Data.DataColumn
+        
+        Private columnQta26 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo26 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa26 As Global.System.Data.DataColumn
+        
+        Private columnQta27 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo27 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa27 As Global.System.Data.DataColumn
+        
+        Private columnQta28 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo28 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa28 As Global.System.Data.DataColumn
+        
+        Private columnQta29 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo29 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa29 As Global.System.Data.DataColumn
+        
+        Private columnQta30 As Global.System.Data.DataColumn
+        
+        Private columnPrezzo30 As Global.System.Data.DataColumn
+        
+        Private columnQtaEvasa30 As Global.System.Data.DataColumn
+        
+        Private columnDtaIns As Global.System.Data.DataColumn
+        
+        Private columnDtaMod As Global.System.Data.DataColumn
+        
+        Private columnStato As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura1 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura2 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura3 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura4 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura5 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura6 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura7 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura8 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura9 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura10 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura11 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura12 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura13 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura14 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura15 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura16 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura17 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura18 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura19 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura20 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura21 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura22 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura23 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura24 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura25 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura26 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura27 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura28 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura29 As Global.System.Data.DataColumn
+        
+        Private columnQtaFattura30 As Global.System.Data.DataColumn
+        
+        Public Event DocumentoD_TagliaColoreRowChanging As DocumentoD_TagliaColoreRowChangeEventHandler
+        
+        Public Event DocumentoD_TagliaColoreRowChanged As DocumentoD_TagliaColoreRowChangeEventHandler
+        
+        Public Event DocumentoD_TagliaColoreRowDeleting As DocumentoD_TagliaColoreRowChangeEventHandler
+        
+        Public Event DocumentoD_TagliaColoreRowDeleted As DocumentoD_TagliaColoreRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DocumentoD_TagliaColore"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDRifColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIDRif
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NumeroDocumentoTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumeroDocumentoT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RigaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRiga
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SequenzaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSequenza
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ColoreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnColore
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DataConsegnaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDataConsegna
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MoltiplicatoreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMoltiplicatore
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QtaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ValoreLordoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValoreLordo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ValoreNettoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValoreNetto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QtaFascia1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQtaFascia1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QtaFascia2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQtaFascia2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QtaFascia3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQtaFascia3
+            End Get
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

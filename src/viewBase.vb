@@ -1,0 +1,65 @@
+Namespace ContactNet
+Public Class viewBase
+
+
+    Public Sub New()
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+    Protected Sub SetComboValueList(ByRef list As Object, _
+                        ByVal display As String, _
+                        ByVal value As String, _
+                        ByVal control As System.Windows.Forms.ComboBox, _
+                        ByVal dataSource As Object, _
+                        ByVal dataMember As String)
+        control.DataSource = list
+        control.DisplayMember = display
+        control.ValueMember = value
+        ' Bound last, after ValueMember is set, so SelectedValue holds the ValueMember field.
+        SetBinding(control, "SelectedValue", dataSource, dataMember)
+    End Sub
+
+    Protected Sub SetBinding(ByVal control As System.Windows.Forms.Control, _
+                           ByVal propertyName As String, _
+                           ByVal dataSource As Object, _
+                           ByVal dataMember As String)
+        ' Clearing first lets a control be rebound; adding a second binding to the same property
+        ' throws.
+        control.DataBindings.Clear()
+        control.DataBindings.Add(propertyName, dataSource, dataMember)
+    End Sub
+
+    Protected parametri As Hashtable
+    Protected bResetSettings As Boolean = False
+
+
+    Public Overridable Sub start(ByVal params As Hashtable)
+        parametri = params
+    End Sub
+
+    Public Overridable Sub SaveSettings()
+    End Sub
+
+    Public Overridable Sub LoadSettings()
+    End Sub
+
+    Public Function getSettingFileName() As String
+        ' Each derived screen gets its own file, e.g. "ContactNet.viewX.xml", relative to the
+        ' current directory.
+        Return Me.GetType.FullName & ".xml"
+    End Function
+    Public Sub resetSettings()
+        ' Kill raises an error when the file is missing, skipping the reopen.
+        Kill(getSettingFileName())
+        Me.bResetSettings = True
+        frmMain.objCurrentView.LoadObjectView(Me.GetType.FullName, Me.parametri)
+    End Sub
+    
+
+
+End Class
+End Namespace

@@ -1,0 +1,71 @@
+Namespace ContactNet
+Partial Public Class viewDocumento
+    Inherits ContactNet.viewBase
+
+    Friend WithEvents ContactNetDS As ContactNet.ContactNetDS
+    Friend WithEvents uiPmain As Janus.Windows.UI.Dock.UIPanelGroup
+    Friend WithEvents uiOrdine As Janus.Windows.UI.Dock.UIPanelGroup
+    Friend WithEvents uiPTestata As Janus.Windows.UI.Dock.UIPanel
+    Friend WithEvents uiPTestataContainer As Janus.Windows.UI.Dock.UIPanelInnerContainer
+    Friend WithEvents uiPRighe As Janus.Windows.UI.Dock.UIPanel
+    Friend WithEvents uiPRigheContainer As Janus.Windows.UI.Dock.UIPanelInnerContainer
+    Friend WithEvents uiPNoteOrdine As Janus.Windows.UI.Dock.UIPanel
+    Friend WithEvents uiPNoteOrdineContainer As Janus.Windows.UI.Dock.UIPanelInnerContainer
+    Friend WithEvents AnnoStagioneEditBox As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents cmbListino As System.Windows.Forms.ComboBox
+    Friend WithEvents NumeroDocumentoTTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AnagraficaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AnagraficaTableAdapter As ContactNet.ContactNetDSTableAdapters.AnagraficaTableAdapter
+    Friend WithEvents CorriereTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RagioneSocialeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents uiCheckResa As Janus.Windows.EditControls.UICheckBox
+    Friend WithEvents mccSpedizione As Janus.Windows.GridEX.EditControls.MultiColumnCombo
+    Friend WithEvents DataDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CodiceAnagraficaEditBox As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents GridEXRigheDocumento As Janus.Windows.GridEX.GridEX
+    Friend WithEvents NoteMagazzinoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NoteSedeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents cmbPagamento As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbProfilo As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbSconto4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbSconto3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbSconto2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbSconto1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdSalva As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmdSalvaChiudi As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmdSalva1 As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmdSalvaChiudi1 As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents TotaleValoreLordoTextBox As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents TotaleValoreNettoTextBox As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents TotalePezziTextBox As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Sconto3TextBox As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Sconto2TextBox As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Sconto4TextBox As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Sconto1TextBox As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents cmdChiudi As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmdPropaga As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmdPropaga1 As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmbStato As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAgente As System.Windows.Forms.ComboBox
+    Friend WithEvents uiPanelOrdineArticolo As Janus.Windows.UI.Dock.UIPanelGroup
+    Friend WithEvents uiPanelFloatArticolo As Janus.Windows.UI.Dock.UIPanel
+    Friend WithEvents uiPanel0Container As Janus.Windows.UI.Dock.UIPanelInnerContainer
+    Friend WithEvents pbArticolo As System.Windows.Forms.PictureBox
+    Friend WithEvents uiPanel0 As Janus.Windows.UI.Dock.UIPanel
+    Friend WithEvents uiPanelFloatGiacenza As Janus.Windows.UI.Dock.UIPanel
+    Friend WithEvents uiPanelFloatGiacenzaContainer As Janus.Windows.UI.Dock.UIPanelInnerContainer
+    Friend WithEvents GridGiacArticolo As Janus.Windows.GridEX.GridEX
+    Friend WithEvents Ar_DisponibilitaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Ar_DisponibilitaTableAdapter As ContactNet.ContactNetDSTableAdapters.Ar_DisponibilitaTableAdapter
+    Friend WithEvents cmdEsporta As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents NumeroDocumentoTLabel As System.Windows.Forms.Label
+    Friend WithEvents DocumentoTBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DocumentoTTableAdapter As ContactNet.ContactNetDSTableAdapters.DocumentoTTableAdapter
+    Friend WithEvents DocumentoDBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DocumentoDTableAdapter As ContactNet.ContactNetDSTableAdapters.DocumentoDTableAdapter
+    Friend WithEvents cmbStatoEvasione As System.Windows.Forms.ComboBox
+    Friend WithEvents dtpConsegna As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents NumeroRifTextBox As System.Windows.Forms.TextBox
+End Class
+End Namespace

@@ -1,0 +1,212 @@
+Imports Janus.Windows.GridEX
+Imports log4net
+
+
+Namespace ContactNet
+Partial Public Class viewOrdine
+    Inherits viewBase
+
+    ''' <summary>
+    ''' Totals only non-deleted lines. For example, gross values 100 and 50 with quantities 2 and 3
+    ''' give TotaleValoreLordo 150 and TotalePezzi 5. The net value is 150 after the four header
+    ''' discounts.
+    ''' </summary>
+    Public Sub calcolaTotaliDocumento()
+        Dim totale As Decimal = 0
+        Dim totalePezzi As Decimal = 0
+        Dim righe As ContactNetDS.OrdineDRow
+        For Each righe In ContactNetDS.OrdineD.Rows
+            ' Deleted rows must be skipped: reading ValoreLordo or Qta from a row in Deleted state
+            ' throws DeletedRowInaccessibleException.
+            If righe.RowState <> DataRowState.Deleted Then
+               totale += righe.ValoreLordo
+               totalePezzi += righe.Qta
+            End If
+        Next
+        ' Commits pending header edits, such as a discount just typed, into the row so that
+        ' calcolaSconto reads the current Sconto values.
+        Me.OrdineTBindingSource.EndEdit()
+        Me.OrdineTBindingSource.Current.row.item("TotalePezzi") = totalePezzi
+        Me.OrdineTBindingSource.Current.row.item("TotaleValoreLordo") = totale
+        Me.OrdineTBindingSource.Current.row.item("TotaleValoreNetto") = calcolaSconto(totale)
+        OrdineTBindingSource.ResetBindings(False)
+    End Sub
+
+    ''' <summary>
+    ''' Only DBNull discounts become 0; discounts already set are kept.
+    ''' </summary>
+    Public Sub azzeraSconto()
+        For i As Integer = 1 To 4
+            If IsDBNull(Me.OrdineTBindingSource.Current.row.item("Sconto" & i)) Then
+                Me.OrdineTBindingSource.Current.row.item("Sconto" & i) = 0
+            End If
+        Next
+    End Sub
+
+    Public Function calcolaSconto(ByVal valore As Decimal) As Decimal
+        ' Must run first: converting a DBNull discount to Decimal throws InvalidCastException.
+        azzeraSconto()
+        Dim valoreNetto As Decimal = valore
+        Dim s1 As Decimal = Me.OrdineTBindingSource.Current.row.item("Sconto1")
+        Dim s2 As Decimal = Me.OrdineTBindingSource.Current.row.item("Sconto2")
+        Dim s3 As Decimal = Me.OrdineTBindingSource.Current.row.item("Sconto3")
+        Dim s4 As Decimal = Me.OrdineTBindingSource.Current.row.item("Sconto4")
+        Return OrdineManager.calcolaSconto(valore, s1, s2, s3, s4)
+    End Function
+
+    ''' <summary>
+    ''' Copies only code, line and description. Quantity and values are not set here.
+    ''' </summary>
+    Public Sub preparaRigaOrdine(ByVal riga As ContactNetDS.OrdineDRow, ByVal articolo As ContactNetDS.Articoli_CampionarioRow)
+        riga.CodiceArticolo = articolo.Codice
+        riga.LineaArticolo = articolo.Linea
+        riga.DescrizioneArticolo = articolo.Descrizione
+    End Sub
+
+    ''' <summary>
+    ''' With bSettaDatiSconto False, no order field is written. Only the customer display, the
+    ''' warning and the shipping sites are refreshed.
+    ''' </summary>
+    Protected Sub settaCampiAnagrafica(ByVal anagraficaRow As ContactNetDS.AnagraficaRow, Optional ByVal bSettaDatiSconto As Boolean = True)
+        Dim risposta As ContactNetDS.Sk_RisposteRow
+        If Not anagraficaRow Is Nothing Then
+            Me.AnagraficaBindingSource.DataSource = anagraficaRow
+            If bSettaDatiSconto Then
+                Me.OrdineTBindingSource.Current.row.IDAnagrafica = anagraficaRow("ID")
+                Me.OrdineTBindingSource.Current.row.IDListino = anagraficaRow("IDListino")
+                ' "/CAMP" selects the sample catalogue: discounts and payment then come from user
+                ' settings, not from the customer.
+                If Me.OrdineTBindingSource.Current.row.AnnoStagione <> "/CAMP" Then
+                    Me.OrdineTBindingSource.Current.row.CodiceSconto1 = IIf(IsDBNull(anagraficaRow("CodiceSconto1")), 0, anagraficaRow("CodiceSconto1"))
+                    Me.OrdineTBindingSource.Current.row.CodiceSconto2 = IIf(IsDBNull(anagraficaRow("CodiceSconto2")), 0, anagraficaRow("CodiceSconto2"))
+                    Me.OrdineTBindingSource.Current.row.CodiceSconto3 = IIf(IsDBNull(anagraficaRow("CodiceSconto3")), 0, anagraficaRow("CodiceSconto3"))
+                    Me.OrdineTBindingSource.Current.row.CodiceSconto4 = IIf(IsDBNull(anagraficaRow("CodiceSconto4")), 0, anagraficaRow("CodiceSconto4"))
+                    Me.OrdineTBindingSource.Current.row.Sconto1 = IIf(IsDBNull(anagraficaRow("Sconto1")), 0, anagraficaRow("Sconto1"))
+                    Me.OrdineTBindingSource.Current.row.Sconto2 = IIf(IsDBNull(anagraficaRow("Sconto2")), 0, anagraficaRow("Sconto2"))
+                    Me.OrdineTBindingSource.Current.row.Sconto3 = IIf(IsDBNull(anagraficaRow("Sconto3")), 0, anagraficaRow("Sconto3"))
+                    Me.OrdineTBindingSource.Current.row.Sconto4 = IIf(IsDBNull(anagraficaRow("Sconto4")), 0, anagraficaRow("Sconto4"))
+                    If Not IsDBNull(anagraficaRow("Pagamento")) Then
+                        Me.OrdineTBindingSource.Current.row.Pagamento = anagraficaRow("Pagamento")
+                    Else
+                        Me.OrdineTBindingSource.Current.row.Pagamento = ""
+                    End If
+                    If Not IsDBNull(anagraficaRow("Corriere")) Then
+                        Me.OrdineTBindingSource.Current.row.Corriere = anagraficaRow("Corriere")
+                    Else
+                        Me.OrdineTBindingSource.Current.row.Corriere = ""
+                    End If
+                    If Not IsDBNull(anagraficaRow("Causale")) Then
+                        Me.OrdineTBindingSource.Current.row.Causale = anagraficaRow("Causale")
+                    Else
+                        Me.OrdineTBindingSource.Current.row.Causale = ""
+                    End If
+                    If Not IsDBNull(anagraficaRow("Agente")) Then
+                        Me.OrdineTBindingSource.Current.row.Agente = anagraficaRow("Agente")
+                    Else
+                        Me.OrdineTBindingSource.Current.row.Agente = ""
+                    End If
+                Else
+                    Me.OrdineTBindingSource.Current.row.Pagamento = SettingsManager.ReadSetting("SETTINGS", "PagamentoCampionario", "", frmMain.utenteCorrente.Nome)
+                    ' The setting is read as text, with "0" when absent, and stored into Sconto1.
+                    ' The other three discounts are always cleared.
+                    Me.OrdineTBindingSource.Current.row.Sconto1 = SettingsManager.ReadSetting("SETTINGS", "ScontoCampionario", "0", frmMain.utenteCorrente.Nome)
+                    Me.OrdineTBindingSource.Current.row.Sconto2 = 0
+                    Me.OrdineTBindingSource.Current.row.Sconto3 = 0
+                    Me.OrdineTBindingSource.Current.row.Sconto4 = 0
+                End If
+            End If
+            ' Checked even when bSettaDatiSconto is False, so the warning appears every time a
+            ' customer is applied.
+            If anagraficaRow("stato") = "PRATICA LEGALE" Then
+                frmMsgBox.MostraMessaggio("Attenzione il cliente si trova nello status <PRATICA LEGALE>", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+            End If
+
+            risposta = Nothing
+            mccSpedizione.DataSource = AnagraficaManager.getSediAnagrafica(anagraficaRow("ID").ToString)
+            OrdineTBindingSource.ResetBindings(False)
+            AnagraficaBindingSource.ResetBindings(False)
+        End If
+    End Sub
+
+    Protected Sub settaAnnnoStagione(ByVal annoStagione As String)
+        Try
+            If annoStagione <> "" Then
+                bLoadListino = True
+                Me.OrdineTBindingSource.Current.row.AnnoStagione = annoStagione
+                If annoStagione <> "/CAMP" Then
+                    grigliaListinoBindindSource.DataMember = "ListinoOrdine"
+                    grigliaListinoBindindSource.DataSource = Me.ContactNetDS
+                    GridEXListino.CurrentLayout = GridEXListino.Layouts("Listino")
+                    If Not GridEXListino.CurrentLayout Is Nothing Then
+                        GridEXListino.CurrentLayout.DataSource = grigliaListinoBindindSource
+                    End If
+                    ' Cleared first so rows from the previously loaded season are not mixed with
+                    ' the new ones.
+                    Me.ContactNetDS.ListinoOrdine.Clear()
+                    ListinoManager.getInstance.getListino("EUI", annoStagione, Me.ContactNetDS.ListinoOrdine)
+                Else
+                    grigliaListinoBindindSource.DataMember = "Articoli_Campionario"
+                    grigliaListinoBindindSource.DataSource = Me.ContactNetDS
+                    GridEXListino.CurrentLayout = GridEXListino.Layouts("Articoli")
+                    If Not GridEXListino.CurrentLayout Is Nothing Then
+                        GridEXListino.CurrentLayout.DataSource = grigliaListinoBindindSource
+                    End If
+                End If
+                grigliaListinoBindindSource.ResetBindings(False)
+                OrdineTBindingSource.ResetBindings(False)
+
+            End If
+        Catch ex As Exception
+
+        Finally
+            ' Reset in Finally so the flag is cleared even when loading fails.
+            bLoadListino = False
+        End Try
+    End Sub
+
+#Region "Data Consegna"
+
+    ''' <summary>
+    ''' SelectionChangeCommitted is raised for user selections, not for values set from code.
+    ''' </summary>
+    Private Sub cmbConsegnaAnno_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbConsegnaAnno.SelectionChangeCommitted
+        controllaDataConsegna()
+    End Sub
+
+    Private Sub cmbConsegnaMese_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbConsegnaMese.SelectionChangeCommitted
+        controllaDataConsegna()
+    End Sub
+
+    Private Sub cmbConsegnaGiorno_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbConsegnaGiorno.SelectionChangeCommitted
+        controllaDataConsegna()
+    End Sub
+
+    Public Sub controllaDataConsegna()
+        Dim dataConsegna As Date
+        Dim dataValida As Date
+        If AnnoStagioneEditBox.Text <> "/CAMP" Then
+            dataConsegna = GetDataConsegna()
+            ' Takes the text after the first "/", so "XX/YY" passes "YY". Text without "/" throws
+            ' IndexOutOfRangeException.
+            dataValida = OrdineManager.ValidaDataConsegna(DataDateTimePicker.Value, Split(AnnoStagioneEditBox.Text, "/")(1))
+            ' An earlier date is replaced with the earliest allowed one, and the combos are set
+            ' again to match.
+            If dataConsegna < dataValida Then
+                frmMsgBox.MostraMessaggio("Attenzione data consegna non valida! ", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+                Me.OrdineTBindingSource.Current.Row.item("dataConsegna") = dataValida
+                SettaComboConsegna()
+            End If
+        End If
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' Totals are recomputed after rows are removed from the grid.
+    ''' </summary>
+    Private Sub GridEXRigheOrdine_RecordsDeleted(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXRigheOrdine.RecordsDeleted
+        calcolaTotaliDocumento()
+    End Sub
+
+End Class
+End Namespace
