@@ -956,7 +956,7 @@ Partial Public Class ContactNetDS
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub AddDocumentoD_TagliaColoreRow(ByVal row As DocumentoD_TagliaColoreRow)
+        Public Overloads Sub AddDocumentoD_TagliaColoreRow(ByVal row As DocumentoD_TagliaColoreRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -11,7 +11,7 @@ Class Program
         ' Must run before any window is created, or it throws.
         Application.SetCompatibleTextRenderingDefault(False)
         ' Blocks until the main window closes.
-        Application.Run(New frmMain())
+        Application.Run(frmMain)
     End Sub
 End Class
 End Namespace

@@ -43,6 +43,25 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=ContactNet;User ID=contactnet;Password=contactnet")>  _
+        Public ReadOnly Property ContactNet_ConnectionString() As String
+            Get
+                Return CType(Me("ContactNet_ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("SELECT * FROM DocumentoD WHERE NumeroDocumentoT = @numero ORDER BY Riga")>  _
+        Public ReadOnly Property ssqlExportDocumento() As String
+            Get
+                Return CType(Me("ssqlExportDocumento"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

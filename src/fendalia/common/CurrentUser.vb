@@ -80,10 +80,10 @@ Public Class CurrentUser
             Password:=Password, _
             Descrizione:=Descrizione, _
             userIns:=Me.mNome, _
-            dtaIns:=Now(), _
+            DataIns:=Now(), _
             tipo:=Tipo.ToString, _
             userMod:="", _
-            dtaMod:=data)
+            DataMod:=data)
     End Sub
 
     Public Sub Cancella(ByVal Nome As String)
@@ -99,7 +99,7 @@ Public Class CurrentUser
              Password:=NuovaPassword, _
              Descrizione:=NuovaDescrizione, _
              tipo:=NuovoTipo.ToString, _
-             dtaMod:=Now, _
+             DataMod:=Now, _
              userMod:=Me.mNome, _
              Original_Nome:=NomeOriginale)
     End Sub
