@@ -1,0 +1,196 @@
+Namespace ContactNet.ContactNetDSTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=8.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class ListinoOrdineTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "ListinoOrdine"
+            tableMapping.ColumnMappings.Add("AnnoStagione", "AnnoStagione")
+            tableMapping.ColumnMappings.Add("CodiceListino", "CodiceListino")
+            tableMapping.ColumnMappings.Add("CodiceColore", "CodiceColore")
+            tableMapping.ColumnMappings.Add("DescrizioneColore", "DescrizioneColore")
+            tableMapping.ColumnMappings.Add("Ubicazione", "Ubicazione")
+            tableMapping.ColumnMappings.Add("ID", "ID")
+            tableMapping.ColumnMappings.Add("Linea", "Linea")
+            tableMapping.ColumnMappings.Add("Codice", "Codice")
+            tableMapping.ColumnMappings.Add("Descrizione", "Descrizione")
+            tableMapping.ColumnMappings.Add("Famiglia", "Famiglia")
+            tableMapping.ColumnMappings.Add("Sottofamiglia", "Sottofamiglia")
+            tableMapping.ColumnMappings.Add("SubSottoFamiglia", "SubSottoFamiglia")
+            tableMapping.ColumnMappings.Add("Categoria", "Categoria")
+            tableMapping.ColumnMappings.Add("Sottocategoria", "Sottocategoria")
+            tableMapping.ColumnMappings.Add("TipoConfezione", "TipoConfezione")
+            tableMapping.ColumnMappings.Add("Confezione", "Confezione")
+            tableMapping.ColumnMappings.Add("Stato", "Stato")
+            tableMapping.ColumnMappings.Add("AliquotaIva", "AliquotaIva")
+            tableMapping.ColumnMappings.Add("UM", "UM")
+            tableMapping.ColumnMappings.Add("PXC", "PXC")
+            tableMapping.ColumnMappings.Add("Tipo", "Tipo")
+            tableMapping.ColumnMappings.Add("Taglie", "Taglie")
+            tableMapping.ColumnMappings.Add("TagliaMin", "TagliaMin")
+            tableMapping.ColumnMappings.Add("TagliaMax", "TagliaMax")
+            tableMapping.ColumnMappings.Add("TagliaMaxPrezzo1", "TagliaMaxPrezzo1")
+            tableMapping.ColumnMappings.Add("TagliaMaxPrezzo2", "TagliaMaxPrezzo2")
+            tableMapping.ColumnMappings.Add("TagliaMaxPrezzo3", "TagliaMaxPrezzo3")
+            tableMapping.ColumnMappings.Add("Obsoleto", "Obsoleto")
+            tableMapping.ColumnMappings.Add("DataObsolescenza", "DataObsolescenza")
+            tableMapping.ColumnMappings.Add("Composizione", "Composizione")
+            tableMapping.ColumnMappings.Add("Origine", "Origine")
+            tableMapping.ColumnMappings.Add("Costo", "Costo")
+            tableMapping.ColumnMappings.Add("Prezzo", "Prezzo")
+            tableMapping.ColumnMappings.Add("Immagine", "Immagine")
+            tableMapping.ColumnMappings.Add("ID_Rif", "ID_Rif")
+            tableMapping.ColumnMappings.Add("Codice_Rif", "Codice_Rif")
+            tableMapping.ColumnMappings.Add("ID_Provv", "ID_Provv")
+            tableMapping.ColumnMappings.Add("Codice_Provv", "Codice_Provv")
+            tableMapping.ColumnMappings.Add("Flags", "Flags")
+            tableMapping.ColumnMappings.Add("Note", "Note")
+            tableMapping.ColumnMappings.Add("Campagna", "Campagna")
+            tableMapping.ColumnMappings.Add("Descrizione2", "Descrizione2")
+            tableMapping.ColumnMappings.Add("ColorePrincipale", "ColorePrincipale")
+            tableMapping.ColumnMappings.Add("Disponibilita", "Disponibilita")
+            tableMapping.ColumnMappings.Add("GroupIns", "GroupIns")
+            tableMapping.ColumnMappings.Add("UserIns", "UserIns")
+            tableMapping.ColumnMappings.Add("DtaIns", "DtaIns")
+            tableMapping.ColumnMappings.Add("GroupMod", "GroupMod")
+            tableMapping.ColumnMappings.Add("UserMod", "UserMod")
+            tableMapping.ColumnMappings.Add("DtaMod", "DtaMod")
+            tableMapping.ColumnMappings.Add("IDArticolo", "IDArticolo")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = Global.My.MySettings.Default.ContactNet_ConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT Ar_Listini.AnnoStagione, Ar_Listini.CodiceListino, Ar_Colori.CodiceColore"& _ 
+                ", Ar_Colori.Descrizione AS DescrizioneColore, Ar_Colori.Ubicazione, Articoli.ID,"& _ 
+                " Articoli.Linea, Articoli.Codice, Articoli.Descrizione, Articoli.Famiglia, Artic"& _ 
+                "oli.Sottofamiglia, Articoli.SubSottoFamiglia, Articoli.Categoria, Articoli.Sotto"& _ 
+                "categoria, Articoli.TipoConfezione, Articoli.Confezione, Articoli.Stato, Articol"& _ 
+                "i.AliquotaIva, Articoli.UM, Articoli.PXC, Articoli.Tipo, Articoli.Taglie, Artico"& _ 
+                "li.TagliaMin, Articoli.TagliaMax, Articoli.TagliaMaxPrezzo1, Articoli.TagliaMaxP"& _ 
+                "rezzo2, Articoli.TagliaMaxPrezzo3, Articoli.Obsoleto, Articoli.DataObsolescenza,"& _ 
+                " Articoli.Composizione, Articoli.Origine, Articoli.Costo, Articoli.Prezzo, Artic"& _ 
+                "oli.Immagine, Articoli.ID_Rif, Articoli.Codice_Rif, Articoli.ID_Provv, Articoli."& _ 
+                "Codice_Provv, Articoli.Flags, Articoli.Note, Articoli.Campagna, Articoli.Descriz"& _ 
+                "ione2, Articoli.ColorePrincipale, Articoli.Disponibilita, Articoli.GroupIns, Art"& _ 
+                "icoli.UserIns, Articoli.DtaIns, Articoli.GroupMod, Articoli.UserMod, Articoli.Dt"& _ 
+                "aMod, Articoli.ID AS IDArticolo FROM dbo.Ar_Listini INNER JOIN dbo.Articoli ON A"& _ 
+                "r_Listini.CodiceArticolo = Articoli.Codice AND Ar_Listini.Linea = Articoli.Linea"& _ 
+                " LEFT OUTER JOIN dbo.Ar_Colori ON Articoli.Codice = Ar_Colori.CodiceArticolo AND"& _ 
+                " Articoli.Linea = Ar_Colori.Linea WHERE (Ar_Listini.CodiceListino = @CodiceListi"& _ 
+                "no) AND (Ar_Listini.AnnoStagione = @AnnoStagione)"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CodiceListino", Global.System.Data.SqlDbType.NVarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "CodiceListino", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@AnnoStagione", Global.System.Data.SqlDbType.NVarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "AnnoStagione", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As ContactNetDS.ListinoOrdineDataTable, ByVal CodiceListino As String, ByVal AnnoStagione As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (CodiceListino Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(CodiceListino,String)
+            End If
+            If (AnnoStagione Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(AnnoStagione,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+    End Class
+End Namespace
