@@ -86,6 +86,7 @@ Public Class frmDialogSceltaArticoloOrdine
             If articoloListinoDT.Rows.Count = 1 Then
                 Me.articoloListino = articoloListinoDT.Rows(0)
             Else
+                Me.articoloListino = Nothing
             End If
 
             ' "/CAMP" rows get no package and no delivery-date check.
@@ -134,6 +135,8 @@ Public Class frmDialogSceltaArticoloOrdine
                 ' With a package, sizes cannot be typed; they come only from the multiplier.
                 If Not package Is Nothing Then
                     gridScelta.RootTable.Columns("Qta" & i).EditType = Janus.Windows.GridEX.EditType.NoEdit
+                Else
+                    gridScelta.RootTable.Columns("Qta" & i).EditType = Janus.Windows.GridEX.EditType.TextBox
                 End If
             Next
         Next

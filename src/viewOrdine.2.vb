@@ -58,6 +58,55 @@ Partial Public Class viewOrdine
         fs.Close()
     End Function
 
+    Public Function getKey() As String
+        Return Me.NumeroOrdineTTextBox.Text
+    End Function
+
+    Public Function salva() As Boolean
+        Try
+            ' Pushes pending edits from the bound controls into the rows before saving.
+            Me.OrdineTBindingSource.EndEdit()
+            Me.OrdineDBindingSource.EndEdit()
+            Me.Validate()
+            OrdineManager.salva(Me.ContactNetDS.OrdineT, Me.ContactNetDS.OrdineD, Me.ContactNetDS.OrdineD_TagliaColore)
+            ' Accepted only after a successful save, so after an error a new save retries them.
+            Me.ContactNetDS.AcceptChanges()
+            Return True
+        Catch ex As Exception
+            frmMsgBox.MostraMessaggio("Errore salva ordine.." & ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+        End Try
+        Return False
+    End Function
+
+    Public Sub chiudi()
+        frmMain.objCurrentView.UnloadObjectView()
+    End Sub
+
+    ''' <summary>
+    ''' cmdPropaga (shown only in the model procedure) is not handled: nothing in the program says
+    ''' what it propagates.
+    ''' </summary>
+    Private Sub cmdViewManager_CommandClick(ByVal sender As Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles cmdViewManager.CommandClick
+        Select Case e.Command.Key
+            Case "cmdSalva"
+                salva()
+            Case "cmdSalvaChiudi"
+                If salva() Then
+                    chiudi()
+                End If
+            Case "cmdChiudi"
+                chiudi()
+            Case "cmdEsporta"
+                Dim dlgFile As New SaveFileDialog
+                dlgFile.DefaultExt = "XLS"
+                dlgFile.FileName = "Ordine"
+                dlgFile.Filter = "File XLS|*.XLS"
+                If dlgFile.ShowDialog = DialogResult.OK Then
+                    exportExcel(dlgFile.FileName)
+                End If
+        End Select
+    End Sub
+
     Sub loadLayout()
         ' Dir returns "" when the file is absent, so the designer layout stays in place.
         If Dir(getLayoutPath) <> "" Then
@@ -105,7 +154,7 @@ Partial Public Class viewOrdine
                 cmdSalvaChiudi.Visible = Janus.Windows.UI.InheritableBoolean.False
                 cmdPropaga.Visible = Janus.Windows.UI.InheritableBoolean.True
             End If
-            ' If no customer was chosen, no order row is created, and the form is only re-enabled.
+            ' If no customer was chosen, no order row is created and the view is marked not loaded.
             If Not ris.cliente Is Nothing Then
 
                 '###########INIZIO CREAZIONE ORDINE
@@ -150,6 +199,9 @@ Partial Public Class viewOrdine
                 If params.ContainsKey("statoOrdine") Then
                     OrdineTBindingSource.Current.row.item("statoOrdine") = params("statoOrdine")
                 End If
+            Else
+                ' With no customer chosen there is no order to show.
+                bLoaded = False
             End If
             Me.Enabled = True
         Else

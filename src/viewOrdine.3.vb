@@ -122,7 +122,9 @@ Partial Public Class viewOrdine
             End If
 
             risposta = Nothing
+            bLoadSpedizione = True
             mccSpedizione.DataSource = AnagraficaManager.getSediAnagrafica(anagraficaRow("ID").ToString)
+            bLoadSpedizione = False
             OrdineTBindingSource.ResetBindings(False)
             AnagraficaBindingSource.ResetBindings(False)
         End If
@@ -200,6 +202,138 @@ Partial Public Class viewOrdine
     End Sub
 
 #End Region
+
+    ''' <summary>
+    ''' A discount typed in the header recomputes the net total with the new value.
+    ''' </summary>
+    Private Sub ScontoTextBox_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sconto1TextBox.ValueChanged, Sconto2TextBox.ValueChanged, Sconto3TextBox.ValueChanged, Sconto4TextBox.ValueChanged
+        If Me.OrdineTBindingSource.Current Is Nothing Then
+            Return
+        End If
+        ' Writes the edited discount into its column of the header row before the net total is
+        ' recomputed.
+        Dim colonna As String = CType(sender, Control).DataBindings("Value").BindingMemberInfo.BindingField
+        Me.OrdineTBindingSource.Current.row.item(colonna) = IIf(sender.Value Is Nothing, DBNull.Value, sender.Value)
+        ' With no gross total the net total is left unchanged.
+        If Not IsDBNull(Me.OrdineTBindingSource.Current.row("TotaleValoreLordo")) Then
+            Me.OrdineTBindingSource.Current.row.item("TotaleValoreNetto") = calcolaSconto(Me.OrdineTBindingSource.Current.row("TotaleValoreLordo"))
+            Me.OrdineTBindingSource.ResetBindings(False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The chosen shipping site (a row of the customer's sites) is copied into the order header;
+    ''' skipped while settaCampiAnagrafica is loading the sites.
+    ''' </summary>
+    Private Sub mccSpedizione_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mccSpedizione.ValueChanged
+        If Not bLoadSpedizione AndAlso TypeOf Me.mccSpedizione.SelectedItem Is DataRowView AndAlso Not Me.OrdineTBindingSource.Current Is Nothing Then
+            Dim sede As DataRow = Me.mccSpedizione.SelectedItem.row
+            Me.OrdineTBindingSource.Current.row.item("ID_Sped") = sede.Item("ID").ToString
+            ' The site code is stored from its seventh character onward, as the documents do.
+            Me.OrdineTBindingSource.Current.row.item("Codice_Sped") = Mid(sede.Item("Codice"), 7)
+            Me.OrdineTBindingSource.Current.row.item("RagioneSociale_Sped") = sede.Item("RagioneSociale")
+            Me.OrdineTBindingSource.Current.row.item("RagioneSociale2_Sped") = sede.Item("RagioneSociale2")
+            Me.OrdineTBindingSource.Current.row.item("Indirizzo_Sped") = sede.Item("Indirizzo")
+            Me.OrdineTBindingSource.Current.row.item("Cap_Sped") = sede.Item("Cap")
+            Me.OrdineTBindingSource.Current.row.item("Localita_Sped") = sede.Item("Localita")
+            Me.OrdineTBindingSource.Current.row.item("Provincia_Sped") = sede.Item("Provincia")
+        End If
+    End Sub
+
+    Private Sub GridEXRigheOrdine_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXRigheOrdine.DoubleClick
+        modificaRiga()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the current line's sizes and colours in the article dialog; on OK the line's
+    ''' quantity, value and totals are rebuilt from them.
+    ''' </summary>
+    Public Sub modificaRiga()
+        If GridEXRigheOrdine.CurrentRow Is Nothing OrElse GridEXRigheOrdine.CurrentRow.DataRow Is Nothing Then
+            Return
+        End If
+        Dim rigaOrdine As ContactNetDS.OrdineDRow = GridEXRigheOrdine.CurrentRow.DataRow.row
+        Dim taglieRiga As New ContactNetDS.OrdineD_TagliaColoreDataTable
+        For Each rigaTaglia As ContactNetDS.OrdineD_TagliaColoreRow In rigaOrdine.GetOrdineD_TagliaColoreRows
+            taglieRiga.ImportRow(rigaTaglia)
+        Next
+        Dim taglieColore As ContactNetDS.OrdineD_TagliaColoreDataTable
+        taglieColore = articoloDialog.seleziona(rigaOrdine.CodiceArticolo, rigaOrdine.LineaArticolo, NumeroOrdineTTextBox.Text, rigaOrdine.Riga, AnnoStagioneEditBox.Text, DataDateTimePicker.Value, GetDataConsegna(), taglieRiga)
+        aggiornaRigaDaTaglie(rigaOrdine, taglieColore)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the photo (file Immagine under pathImg) and the stock of the article selected in the
+    ''' price list; skipped while settaAnnnoStagione is loading the list.
+    ''' </summary>
+    Private Sub GridEXListino_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXListino.SelectionChanged
+        If bLoadListino OrElse GridEXListino.CurrentRow Is Nothing OrElse GridEXListino.CurrentRow.DataRow Is Nothing Then
+            Return
+        End If
+        Dim rigaListino As DataRow = GridEXListino.CurrentRow.DataRow.row
+
+        Dim fileImg As String = ""
+        If pathImg <> "" AndAlso Not IsDBNull(rigaListino.Item("Immagine")) AndAlso rigaListino.Item("Immagine") <> "" Then
+            fileImg = System.IO.Path.Combine(pathImg, rigaListino.Item("Immagine"))
+        End If
+        If fileImg <> "" AndAlso System.IO.File.Exists(fileImg) Then
+            pbArticolo.Image = Image.FromFile(fileImg)
+        Else
+            pbArticolo.Image = Nothing
+        End If
+
+        caricaGiacenza(rigaListino.Item("Codice"), rigaListino.Item("Linea"))
+    End Sub
+
+    Private Sub caricaGiacenza(ByVal codiceArticolo As String, ByVal linea As String)
+        Dim conn As New SqlClient.SqlConnection(My.Settings.ContactNet_ConnectionString)
+        Dim cm As New SqlClient.SqlCommand("SELECT * FROM dbo.Ar_Disponibilita WHERE CodiceArticolo = @codiceArticolo AND Linea = @linea", conn)
+        cm.Parameters.Add("@codiceArticolo", SqlDbType.NVarChar).Value = codiceArticolo
+        cm.Parameters.Add("@linea", SqlDbType.NVarChar).Value = linea
+        Me.ContactNetDS.Ar_Disponibilita.Clear()
+        Dim da As New SqlClient.SqlDataAdapter(cm)
+        da.Fill(Me.ContactNetDS.Ar_Disponibilita)
+    End Sub
+
+    ''' <summary>
+    ''' In the sample catalogue ("/CAMP") the grid lists Articoli_Campionario, which is loaded here
+    ''' from the code and description typed in the filter row (the filter compares with
+    ''' Contains). The seasonal price list is loaded whole by settaAnnnoStagione and only filtered.
+    ''' </summary>
+    Private Sub GridEXListino_FilterApplied(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXListino.FilterApplied
+        If AnnoStagioneEditBox.Text = "/CAMP" Then
+            Dim codice As String = valoreFiltro(GridEXListino.RootTable.FilterApplied, "Codice")
+            Dim descrizione As String = valoreFiltro(GridEXListino.RootTable.FilterApplied, "Descrizione")
+            bLoadListino = True
+            Try
+                ArticoloManager.findByCodiceDescrizioneCampionario(Me.ContactNetDS.Articoli_Campionario, "%" & codice & "%", "%" & descrizione & "%")
+            Finally
+                bLoadListino = False
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The value typed for a column in the grid's filter, or "".
+    ''' </summary>
+    Private Function valoreFiltro(ByVal filtro As GridEXFilterCondition, ByVal colonna As String) As String
+        If filtro Is Nothing Then
+            Return ""
+        End If
+        If Not filtro.Column Is Nothing Then
+            If String.Compare(filtro.Column.Key, colonna, True) = 0 Then
+                Return "" & filtro.Value1
+            End If
+            Return ""
+        End If
+        For Each condizione As GridEXFilterCondition In filtro.Conditions
+            Dim valore As String = valoreFiltro(condizione, colonna)
+            If valore <> "" Then
+                Return valore
+            End If
+        Next
+        Return ""
+    End Function
 
     ''' <summary>
     ''' Totals are recomputed after rows are removed from the grid.

@@ -140,5 +140,15 @@ Namespace ContactNet.Tests
             Assert.Equal("", ContatoreManager.GetContatore(Chiave()))
         End Sub
 
+        <Fact>
+        Public Sub ReadSetting_ValoreUtentePrimaDelDefault()
+            Dim sezione As String = Chiave()
+            Esegui("INSERT INTO Settings (ID, Utente, Sezione, Chiave, Valore, DtaIns) VALUES (@p0, 'Default', @p1, 'k', 'comune', @p2)", Guid.NewGuid, sezione, Now)
+            Esegui("INSERT INTO Settings (ID, Utente, Sezione, Chiave, Valore, DtaIns) VALUES (@p0, 'mario', @p1, 'k', 'suo', @p2)", Guid.NewGuid, sezione, Now)
+            Assert.Equal("suo", SettingsManager.ReadSetting(sezione, "k", "x", "mario"))
+            Assert.Equal("comune", SettingsManager.ReadSetting(sezione, "k", "x", "anna"))
+            Assert.Equal("x", SettingsManager.ReadSetting(sezione, "assente", "x", "mario"))
+        End Sub
+
     End Class
 End Namespace
