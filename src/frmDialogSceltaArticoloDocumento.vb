@@ -188,10 +188,9 @@ Public Class frmDialogSceltaArticoloDocumento
         gridScelta.RootTable.Columns("colore").HasValueList = True
 
         'carreco le taglie del singolo articolo fra TaglieMin e TagliaMax
-        Dim i As Integer
         ' Normally only sizes TagliaMin to TagliaMax are shown, while "show all sizes" shows 1 to
         ' 30. The check below skips limits that fall outside the 30 size columns.
-        For i = IIf(bMostraTutteLeTaglie, 1, articolo.TagliaMin) To IIf(bMostraTutteLeTaglie, 30, articolo.TagliaMax)
+        For i As Integer = IIf(bMostraTutteLeTaglie, 1, articolo.TagliaMin) To IIf(bMostraTutteLeTaglie, 30, articolo.TagliaMax)
             If i >= 1 And i <= 30 Then
                 gridScelta.RootTable.Columns(quantita & i).Visible = True
                 gridScelta.RootTable.Columns(quantita & i).Width = 55

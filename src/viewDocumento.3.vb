@@ -176,7 +176,7 @@ Partial Public Class viewDocumento
     End Sub
 
 
-    Private Sub GridEXListino_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GridEXListino_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXListino.DoubleClick
         Dim row As DataRow
         row = GridEXListino.CurrentRow.DataRow.row
 

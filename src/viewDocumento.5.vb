@@ -72,7 +72,7 @@ Partial Public Class viewDocumento
                 ' Finally even if an exception occurs; exceptions here are not reported.
                 bLoadListino = True
                 Me.DocumentoTBindingSource.Current.row.AnnoStagione = annoStagione
-                grigliaListinoBindindSource.DataMember = "Articoli"
+                grigliaListinoBindindSource.DataMember = "Articoli_Campionario"
                 grigliaListinoBindindSource.DataSource = Me.ContactNetDS
                 Me.GridEXListino.CurrentLayout = Me.GridEXListino.Layouts("Articoli")
                 ' The grid may have no layout named "Articoli", in which case no layout data
@@ -177,6 +177,199 @@ Partial Public Class viewDocumento
 
     Private Sub GridEXRigheDocumento_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXRigheDocumento.DoubleClick
         modificaRiga(False)
+    End Sub
+
+    ''' <summary>
+    ''' Opens the current line's sizes and colours in the size dialog (its invoiced quantities
+    ''' when fatturazione is True) and updates the line and the totals from what the dialog
+    ''' returns; a cancelled dialog changes nothing.
+    ''' </summary>
+    Public Sub modificaRiga(ByVal fatturazione As Boolean)
+        If DocumentoDBindingSource.Current Is Nothing Then
+            Exit Sub
+        End If
+        Dim riga As ContactNetDS.DocumentoDRow = DocumentoDBindingSource.Current.row
+
+        Dim dlgArt As New frmDialogSceltaArticoloDocumento
+        Dim taglieResult As ContactNetDS.DocumentoD_TagliaColoreDataTable
+        taglieResult = dlgArt.seleziona(riga.CodiceArticolo, riga.LineaArticolo, riga.NumeroDocumentoT, riga.Riga, AnnoStagioneEditBox.Text, DataDateTimePicker.Value, Me.dtpConsegna.Value, copiaTaglieRiga(riga), Nothing, False, fatturazione, False)
+        aggiornaRigaDaTaglie(riga, taglieResult)
+        dlgArt.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' A copy of the line's size/colour rows; aggiornaRigaDaTaglie merges it back by key.
+    ''' </summary>
+    Private Function copiaTaglieRiga(ByVal riga As ContactNetDS.DocumentoDRow) As ContactNetDS.DocumentoD_TagliaColoreDataTable
+        Dim taglie As New ContactNetDS.DocumentoD_TagliaColoreDataTable
+        For Each t As ContactNetDS.DocumentoD_TagliaColoreRow In riga.GetDocumentoD_TagliaColoreRows
+            taglie.ImportRow(t)
+        Next
+        Return taglie
+    End Function
+
+    ''' <summary>
+    ''' Reprices every line's sizes from the price list of the document's season.
+    ''' </summary>
+    Public Sub ricalcolaValori()
+        For Each riga As ContactNetDS.DocumentoDRow In Me.ContactNetDS.DocumentoD.Select()
+            Dim articolo As ContactNetDS.Articoli_CampionarioRow = ArticoloManager.findCampionarioByPK(riga.CodiceArticolo, riga.LineaArticolo)
+            If Not articolo Is Nothing Then
+                Dim listino As ContactNetDS.Ar_ListiniRow = ArticoloManager.getArticoloListino(riga.CodiceArticolo, riga.LineaArticolo, AnnoStagioneEditBox.Text)
+                Dim taglie As ContactNetDS.DocumentoD_TagliaColoreDataTable = copiaTaglieRiga(riga)
+                For Each t As ContactNetDS.DocumentoD_TagliaColoreRow In taglie.Rows
+                    DocumentoManager.settaPrezziXTaglia(articolo, listino, t, True)
+                Next
+                aggiornaRigaDaTaglie(riga, taglie)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Sets every line's invoiced quantities to its quantities, size by size.
+    ''' </summary>
+    Public Sub ricalcolaQtaFattura()
+        For Each riga As ContactNetDS.DocumentoDRow In Me.ContactNetDS.DocumentoD.Select()
+            Dim taglie As ContactNetDS.DocumentoD_TagliaColoreDataTable = copiaTaglieRiga(riga)
+            For Each t As ContactNetDS.DocumentoD_TagliaColoreRow In taglie.Rows
+                Dim qtaFattura As Decimal = 0
+                Dim valoreNetto As Decimal = 0
+                For i As Integer = 1 To 30
+                    t("QtaFattura" & i) = fendalia.common.DbUtil.noNull(t("Qta" & i), 0)
+                    qtaFattura += t("QtaFattura" & i)
+                    If Not IsDBNull(t("Prezzo" & i)) Then
+                        valoreNetto += t("Prezzo" & i) * t("QtaFattura" & i)
+                    End If
+                Next
+                t.QtaFattura = qtaFattura
+                t.ValoreNetto = valoreNetto
+            Next
+            aggiornaRigaDaTaglie(riga, taglie)
+        Next
+    End Sub
+
+    Private Sub cmdViewManager_CommandClick(ByVal sender As Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles cmdViewManager.CommandClick
+        Select Case e.Command.Key
+            Case cmdSalva.Key
+                salva()
+            Case cmdSalvaChiudi.Key
+                If salva() Then
+                    chiudi()
+                End If
+            Case cmdChiudi.Key
+                chiudi()
+            Case cmdEsporta.Key
+                Dim dlg As New SaveFileDialog
+                dlg.DefaultExt = "XLS"
+                dlg.FileName = "Documento"
+                dlg.Filter = "File XLS|*.XLS"
+                If dlg.ShowDialog = DialogResult.OK Then
+                    exportExcel(dlg.FileName)
+                End If
+                dlg.Dispose()
+        End Select
+    End Sub
+
+    Private Sub UiContextMenu1_CommandClick(ByVal sender As Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles UiContextMenu1.CommandClick
+        Select Case e.Command.Key
+            Case cmdEditFattura.Key
+                modificaRiga(True)
+            Case cmdRicalcolaValori.Key
+                ricalcolaValori()
+            Case cmdRicalcolaQtaFattura.Key
+                ricalcolaQtaFattura()
+        End Select
+    End Sub
+
+    Private Sub UiContextMenu2_CommandClick(ByVal sender As Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs) Handles UiContextMenu2.CommandClick
+        Select Case e.Command.Key
+            Case cmdEvadiDocumento.Key
+                evadiDocumento()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Takes, line by line, every open line (not EVASO) of the order or document that the
+    ''' current row of the open-lines grid belongs to.
+    ''' </summary>
+    Public Sub evadiDocumento()
+        If GridEXDocAperti.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
+        Dim corrente As DataRow = GridEXDocAperti.CurrentRow.DataRow.row
+        Dim colonnaNumero As String = "NumeroDocumentoT"
+        If TypeOf corrente Is ContactNetDS.OrdineDRow Then
+            colonnaNumero = "NumeroOrdineT"
+        End If
+        Dim numeroOrigine As String = corrente(colonnaNumero)
+        For Each r As DataRow In corrente.Table.Select("", "Riga")
+            If r(colonnaNumero) = numeroOrigine AndAlso fendalia.common.DbUtil.noNull(r("StatoEvasione"), "") <> "EVASO" Then
+                aggiungiRigaInevasa(r)
+            End If
+        Next
+    End Sub
+
+    Private Sub GridEXDocAperti_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXDocAperti.DoubleClick
+        If Not GridEXDocAperti.CurrentRow Is Nothing Then
+            aggiungiRigaInevasa(GridEXDocAperti.CurrentRow.DataRow.row)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The price-list grid starts with the document's own articles; applying a filter loads the
+    ''' sample articles whose code and description contain the filter row's texts, as the
+    ''' grid's own filter compares.
+    ''' </summary>
+    Private Sub GridEXListino_FilterApplied(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXListino.FilterApplied
+        If bLoadListino Then
+            Exit Sub
+        End If
+        Try
+            bLoadListino = True
+            Dim codice As String = valoreFiltro(GridEXListino.RootTable.FilterApplied, "Codice")
+            Dim descrizione As String = valoreFiltro(GridEXListino.RootTable.FilterApplied, "Descrizione")
+            ArticoloManager.findByCodiceDescrizioneCampionario(Me.ContactNetDS.Articoli_Campionario, "%" & codice & "%", "%" & descrizione & "%")
+            grigliaListinoBindindSource.ResetBindings(False)
+        Finally
+            bLoadListino = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The value the filter compares the column with; empty when the column is not filtered.
+    ''' </summary>
+    Private Function valoreFiltro(ByVal filtro As Janus.Windows.GridEX.GridEXFilterCondition, ByVal colonna As String) As String
+        If filtro Is Nothing Then
+            Return ""
+        End If
+        If Not filtro.Column Is Nothing AndAlso String.Compare(filtro.Column.Key, colonna, True) = 0 Then
+            Return Convert.ToString(filtro.Value1)
+        End If
+        For Each condizione As Janus.Windows.GridEX.GridEXFilterCondition In filtro.Conditions
+            If valoreFiltro(condizione, colonna) <> "" Then
+                Return valoreFiltro(condizione, colonna)
+            End If
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The chosen shipping site's fields go into the document header, as salva does.
+    ''' </summary>
+    Private Sub mccSpedizione_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mccSpedizione.ValueChanged
+        If Me.mccSpedizione.SelectedItem Is Nothing OrElse Me.DocumentoTBindingSource.Current Is Nothing Then
+            Exit Sub
+        End If
+        Dim sede As DataRow = Me.mccSpedizione.SelectedItem.row
+        Dim documento As DataRow = Me.DocumentoTBindingSource.Current.row
+        documento("ID_Sped") = sede("ID").ToString
+        documento("Codice_Sped") = Mid(sede("Codice"), 7)
+        documento("RagioneSociale_Sped") = sede("RagioneSociale")
+        documento("RagioneSociale2_Sped") = sede("RagioneSociale2")
+        documento("Indirizzo_Sped") = sede("Indirizzo")
+        documento("Cap_Sped") = sede("Cap")
+        documento("Localita_Sped") = sede("Localita")
+        documento("Provincia_Sped") = sede("Provincia")
     End Sub
 End Class
 End Namespace

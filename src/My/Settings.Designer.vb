@@ -62,6 +62,15 @@ Namespace My
                 Return CType(Me("ssqlExportDocumento"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("AS400")>  _
+        Public ReadOnly Property cartellaAS400() As String
+            Get
+                Return CType(Me("cartellaAS400"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
