@@ -22,4 +22,4 @@ if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:98
   sleep 1
 fi
-cd src/bin/Debug/net48 && MONO_IOMAP=all mono ContactNet.exe
+cd src/bin/Debug/net48 && mono ContactNet.exe

@@ -36,10 +36,10 @@ Namespace ContactNet.Tests
                    Guid.NewGuid, chiave, sequenza, codice, descrizione, Now)
         End Sub
 
-        Private Shared Function Colonna(ByVal righe() As DataRow, ByVal nome As String) As String()
-            Dim valori(righe.Length - 1) As String
-            For i As Integer = 0 To righe.Length - 1
-                valori(i) = CStr(righe(i)(nome))
+        Private Shared Function Colonna(ByVal righe As DataTable, ByVal nome As String) As String()
+            Dim valori(righe.Rows.Count - 1) As String
+            For i As Integer = 0 To righe.Rows.Count - 1
+                valori(i) = CStr(righe.Rows(i)(nome))
             Next
             Return valori
         End Function
@@ -89,7 +89,7 @@ Namespace ContactNet.Tests
                    Guid.NewGuid, numero, a, Now)
             Dim dt As New ContactNetDS.Articoli_CampionarioDataTable
             Call New ContactNetDSTableAdapters.Articoli_CampionarioTableAdapter().FillByNumeroDocumento(dt, numero)
-            Assert.Equal({a}, Colonna(dt.Select(), "Codice"))
+            Assert.Equal({a}, Colonna(dt, "Codice"))
         End Sub
 
         <Fact>
@@ -103,7 +103,7 @@ Namespace ContactNet.Tests
             Next
             Dim dt As New ContactNetDS.ListinoOrdineDataTable
             ListinoManager.getInstance.getListino("EUI", stagione, dt)
-            Assert.Equal({"01", "02"}, Colonna(dt.Select("", "CodiceColore"), "CodiceColore"))
+            Assert.Equal({"01", "02"}, Colonna(New DataView(dt, "", "CodiceColore", DataViewRowState.CurrentRows).ToTable(), "CodiceColore"))
             Assert.Equal("Gonna", dt(0).Descrizione)
         End Sub
 
@@ -113,7 +113,7 @@ Namespace ContactNet.Tests
             Desvar(k, 2, "B", "Seconda")
             Desvar(k, 1, "A", "Prima")
             Dim dt As ContactNetDS.DesvarDataTable = DescrizioneVarieManager.getDescrizioneByChiave(k)
-            Assert.Equal({"Prima", "Seconda"}, Colonna(dt.Select(), "Descrizione"))
+            Assert.Equal({"Prima", "Seconda"}, Colonna(dt, "Descrizione"))
         End Sub
 
         <Fact>

@@ -25,7 +25,6 @@ if [ -z "${DISPLAY:-}" ]; then
   sleep 1
 fi
 
-export MONO_IOMAP=all
 OUT=tests/bin/Debug/net48
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 (cd "$OUT" && mono "$RUNNER" ContactNet.Tests.dll -noappdomain -parallel none) | tee tests/bin/results.txt

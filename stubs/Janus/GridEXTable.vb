@@ -263,7 +263,23 @@ Namespace Janus.Windows.GridEX
             Set(ByVal value As Integer)
                 mPosition = value
                 Dim v As DataGridViewColumn = ViewColumn()
-                If v IsNot Nothing AndAlso value >= 0 AndAlso value < v.DataGridView.Columns.Count Then v.DisplayIndex = value
+                If v Is Nothing OrElse value < 0 OrElse value >= v.DataGridView.Columns.Count Then Return
+                If Type.GetType("Mono.Runtime") Is Nothing Then
+                    v.DisplayIndex = value
+                    Return
+                End If
+                ' Mono's grid leaves columns of equal display index in no set order, so the new order
+                ' is built by moving each column, in that order, past the last one.
+                Dim order As New List(Of DataGridViewColumn)
+                For Each c As DataGridViewColumn In v.DataGridView.Columns
+                    order.Add(c)
+                Next
+                order.Sort(Function(a, b) a.DisplayIndex.CompareTo(b.DisplayIndex))
+                order.Remove(v)
+                order.Insert(value, v)
+                For Each c As DataGridViewColumn In order
+                    c.DisplayIndex = order.Count
+                Next
             End Set
         End Property
 

@@ -11,8 +11,8 @@ Namespace ContactNet.fendalia.common
 Public Class MyLog
 
 
-    Private Const SystemConfigurationFile As String = "ConfigurationFiles\SystemLog4Net.config"
-    Private Const UserConfigurationFile As String = "ConfigurationFiles\UserLog4Net.config"
+    Private Const SystemConfigurationFile As String = "ConfigurationFiles/SystemLog4Net.config"
+    Private Const UserConfigurationFile As String = "ConfigurationFiles/UserLog4Net.config"
 
     Public Shared Sub SystemDebug(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(SystemConfigurationFile))
