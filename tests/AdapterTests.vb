@@ -5,21 +5,8 @@ Namespace ContactNet.Tests
     ''' </summary>
     Public Class AdapterTests
 
-        Private Const Connessione As String = "Data Source=127.0.0.1,1433;Initial Catalog=ContactNet;User ID=contactnet;Password=contactnet"
 
-        Private Shared Sub Esegui(ByVal sql As String, ByVal ParamArray valori() As Object)
-            Using con As New SqlConnection(Connessione), cmd As New SqlCommand(sql, con)
-                For i As Integer = 0 To valori.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, valori(i))
-                Next
-                con.Open()
-                cmd.ExecuteNonQuery()
-            End Using
-        End Sub
 
-        Private Shared Function Chiave() As String
-            Return "T" & Guid.NewGuid.ToString("N").Substring(0, 12)
-        End Function
 
         Private Shared Sub Articolo(ByVal tabella As String, ByVal codice As String, ByVal linea As String, ByVal descrizione As String)
             Esegui("INSERT INTO " & tabella & " (ID, Codice, Linea, Descrizione, GroupIns, UserIns, DtaIns) VALUES (@p0, @p1, @p2, @p3, 0, 'test', @p4)", _

@@ -13,21 +13,8 @@ Namespace ContactNet.Tests
     ''' </summary>
     Public Class ArchiviTests
 
-        Private Const Connessione As String = "Data Source=127.0.0.1,1433;Initial Catalog=ContactNet;User ID=contactnet;Password=contactnet"
 
-        Private Shared Function Esegui(ByVal sql As String, ByVal ParamArray valori() As Object) As Object
-            Using con As New SqlConnection(Connessione), cmd As New SqlCommand(sql, con)
-                For i As Integer = 0 To valori.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, valori(i))
-                Next
-                con.Open()
-                Return cmd.ExecuteScalar()
-            End Using
-        End Function
 
-        Private Shared Function Chiave() As String
-            Return "T" & Guid.NewGuid.ToString("N").Substring(0, 12)
-        End Function
 
         ''' <summary>A customer, whom the archive lists join to every order and document.</summary>
         Private Shared Function Cliente() As Guid

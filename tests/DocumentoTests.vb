@@ -9,21 +9,8 @@ Namespace ContactNet.Tests
     ''' </summary>
     Public Class DocumentoTests
 
-        Private Const Connessione As String = "Data Source=127.0.0.1,1433;Initial Catalog=ContactNet;User ID=contactnet;Password=contactnet"
 
-        Private Shared Function Chiave() As String
-            Return "T" & Guid.NewGuid.ToString("N").Substring(0, 12)
-        End Function
 
-        Private Shared Function Scalare(ByVal sql As String, ByVal ParamArray valori() As Object) As Object
-            Using con As New SqlConnection(Connessione), cmd As New SqlCommand(sql, con)
-                For i As Integer = 0 To valori.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, valori(i))
-                Next
-                con.Open()
-                Return cmd.ExecuteScalar()
-            End Using
-        End Function
 
         ''' <summary>Sizes 2-4 band 1, 5-6 band 2, 7-8 band 3, 9 in no band.</summary>
         Private Shared Function Articolo() As ContactNetDS.Articoli_CampionarioRow
@@ -48,16 +35,7 @@ Namespace ContactNet.Tests
             Return t
         End Function
 
-        Private Shared Sub Esegui(ByVal sql As String, ByVal ParamArray valori() As Object)
-            Scalare(sql, valori)
-        End Sub
 
-        Private Shared Function Membro(ByVal oggetto As Object, ByVal nome As String) As Object
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-            Dim p As PropertyInfo = oggetto.GetType.GetProperty(nome, flags)
-            If p IsNot Nothing Then Return p.GetValue(oggetto, Nothing)
-            Return oggetto.GetType.GetField(nome, flags).GetValue(oggetto)
-        End Function
 
         ''' <summary>
         ''' A customer with an order line still to deliver (5 pieces of size 1, article in sizes 1-3 at
@@ -130,9 +108,9 @@ Namespace ContactNet.Tests
             Dim righe As New ContactNetDS.DocumentoDDataTable
             Call New ContactNetDSTableAdapters.DocumentoDTableAdapter().FillByNumeroDocumentoT(righe, numero)
             Assert.Equal({ordine, "10", "5"}, {righe(0).NumeroTOrigine, CStr(righe(0).RigaOrigine), CStr(CInt(righe(0).Qta))})
-            Assert.Equal("EVASO", CStr(Scalare("SELECT StatoEvasione FROM OrdineD WHERE NumeroOrdineT = @p0", ordine)))
-            Assert.Equal(5, CInt(Scalare("SELECT QtaEvasa1 FROM OrdineD_TagliaColore WHERE NumeroOrdineT = @p0", ordine)))
-            Assert.Equal(5, CInt(Scalare("SELECT TotalePezzi FROM DocumentoT WHERE NumeroDocumentoT = @p0", numero)))
+            Assert.Equal("EVASO", CStr(Esegui("SELECT StatoEvasione FROM OrdineD WHERE NumeroOrdineT = @p0", ordine)))
+            Assert.Equal(5, CInt(Esegui("SELECT QtaEvasa1 FROM OrdineD_TagliaColore WHERE NumeroOrdineT = @p0", ordine)))
+            Assert.Equal(5, CInt(Esegui("SELECT TotalePezzi FROM DocumentoT WHERE NumeroDocumentoT = @p0", numero)))
         End Sub
 
         <Fact>
@@ -226,7 +204,7 @@ Namespace ContactNet.Tests
             Dim letto As New ContactNetDS.DocumentoD_TagliaColoreDataTable
             Call New ContactNetDSTableAdapters.DocumentoD_TagliaColoreTableAdapter().FillByNumeroDocumentoT(letto, primo)
             Assert.Equal(3D, letto(0).Qta3)
-            Assert.Equal(rif, CStr(Scalare("SELECT NumeroRiferimento FROM DocumentoT WHERE NumeroDocumentoT = @p0", primo)))
+            Assert.Equal(rif, CStr(Esegui("SELECT NumeroRiferimento FROM DocumentoT WHERE NumeroDocumentoT = @p0", primo)))
 
             ' The same reference on an invoice is allowed; on another delivery note it is not.
             Dim altro As New ContactNetDS
@@ -237,15 +215,15 @@ Namespace ContactNet.Tests
             Dim ex As DocumentoManager.DocumentoUniqueRifException = Assert.Throws(Of DocumentoManager.DocumentoUniqueRifException)( _
                 Sub() DocumentoManager.salva(doppio.DocumentoT, doppio.DocumentoD, doppio.DocumentoD_TagliaColore, Nothing))
             Assert.Equal(primo, ex.documentoPresentRow.NumeroDocumentoT)
-            Assert.Equal(0, CInt(Scalare("SELECT COUNT(*) FROM DocumentoD WHERE NumeroDocumentoT = @p0", secondo)))
+            Assert.Equal(0, CInt(Esegui("SELECT COUNT(*) FROM DocumentoD WHERE NumeroDocumentoT = @p0", secondo)))
             Assert.Equal(DataRowState.Added, doppio.DocumentoT(0).RowState)
 
             ' Deleting children and header in one save leaves nothing behind.
             ds.AcceptChanges()
             ds.DocumentoD_TagliaColore(0).Delete() : ds.DocumentoD(0).Delete() : ds.DocumentoT(0).Delete()
             DocumentoManager.salva(ds.DocumentoT, ds.DocumentoD, ds.DocumentoD_TagliaColore, Nothing)
-            Assert.Equal(0, CInt(Scalare("SELECT COUNT(*) FROM DocumentoD_TagliaColore WHERE NumeroDocumentoT = @p0", primo)))
-            Assert.Equal(0, CInt(Scalare("SELECT COUNT(*) FROM DocumentoT WHERE NumeroDocumentoT = @p0", primo)))
+            Assert.Equal(0, CInt(Esegui("SELECT COUNT(*) FROM DocumentoD_TagliaColore WHERE NumeroDocumentoT = @p0", primo)))
+            Assert.Equal(0, CInt(Esegui("SELECT COUNT(*) FROM DocumentoT WHERE NumeroDocumentoT = @p0", primo)))
         End Sub
 
     End Class

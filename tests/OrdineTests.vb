@@ -8,22 +8,8 @@ Namespace ContactNet.Tests
     ''' </summary>
     Public Class OrdineTests
 
-        Private Const Connessione As String = "Data Source=127.0.0.1,1433;Initial Catalog=ContactNet;User ID=contactnet;Password=contactnet"
 
-        Private Shared Sub Esegui(ByVal sql As String, ByVal ParamArray valori() As Object)
-            Using con As New SqlConnection(Connessione), cmd As New SqlCommand(sql, con)
-                For i As Integer = 0 To valori.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, valori(i))
-                Next
-                con.Open()
-                cmd.ExecuteNonQuery()
-            End Using
-        End Sub
 
-        ''' <summary>Designer fields of the view are Friend: read them by name.</summary>
-        Private Shared Function Membro(ByVal oggetto As Object, ByVal nome As String) As Object
-            Return oggetto.GetType().GetProperty(nome, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(oggetto, Nothing)
-        End Function
 
         ''' <summary>The views read the signed-in user from the default instance of frmMain.</summary>
         Private Shared Sub Accedi()

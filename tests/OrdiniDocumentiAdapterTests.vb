@@ -7,11 +7,7 @@ Namespace ContactNet.Tests
     ''' </summary>
     Public Class OrdiniDocumentiAdapterTests
 
-        Private Const Connessione As String = "Data Source=127.0.0.1,1433;Initial Catalog=ContactNet;User ID=contactnet;Password=contactnet"
 
-        Private Shared Function Chiave() As String
-            Return "T" & Guid.NewGuid.ToString("N").Substring(0, 12)
-        End Function
 
         Private Shared Function NuovoCliente(ByVal ragioneSociale As String) As Guid
             Dim dt As New ContactNetDS.AnagraficaDataTable

@@ -7,7 +7,6 @@ Namespace ContactNet.Tests
     ''' </summary>
     Public Class StartTests
 
-        Private Const Connessione As String = "Data Source=127.0.0.1,1433;Initial Catalog=ContactNet;User ID=contactnet;Password=contactnet"
 
         <Fact>
         Public Sub Accesso_SoloUtenteRegistratoConLaSuaPassword()
