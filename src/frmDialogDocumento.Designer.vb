@@ -104,7 +104,6 @@ Partial Class frmDialogDocumento
         'frmDialogDocumento
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoSize = True
         Me.ClientSize = New System.Drawing.Size(1152, 604)
         Me.MaximizeBox = True
         Me.Name = "frmDialogDocumento"

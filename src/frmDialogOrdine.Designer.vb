@@ -91,7 +91,6 @@ Partial Class frmDialogOrdine
         'frmDialogOrdine
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoSize = True
         Me.ClientSize = New System.Drawing.Size(1152, 604)
         Me.MaximizeBox = True
         Me.Name = "frmDialogOrdine"

@@ -120,10 +120,10 @@ Public Class frmDialogSceltaArticoloDocumento
     End Function
 
     ''' <summary>
-    ''' The current row's totals are refreshed on each activation, so rows loaded or merged before
-    ''' ShowDialog show consistent totals.
+    ''' The current row's totals are refreshed when shown and on each activation, so rows loaded
+    ''' or merged before ShowDialog show consistent totals.
     ''' </summary>
-    Private Sub frmDialogSceltaArticoloDocumento_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub frmDialogSceltaArticoloDocumento_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.Shown
         calcolaQtaTotale()
     End Sub
 

@@ -103,7 +103,7 @@ Partial Public Class viewDocumento
 
         ' One file per form name, e.g. a form named viewDocumento uses
         ' viewDocumentoPanelLayout.xml in the application folder.
-        Return My.Application.Info.DirectoryPath + "\" + Me.Name + "PanelLayout.xml"
+        Return Path.Combine(My.Application.Info.DirectoryPath, Me.Name + "PanelLayout.xml")
 
 
     End Function

@@ -54,6 +54,9 @@ Partial Public Class viewDocumento
 
                 DocumentoTBindingSource.Current.row.item("numeroDocumentoT") = numero
                 DocumentoTBindingSource.Current.row.item("data") = Now
+                ' The delivery date picker is bound to this field and takes no null; the valid
+                ' date is set below, once the season is known.
+                DocumentoTBindingSource.Current.row.item("dataConsegna") = Now
                 DocumentoTBindingSource.Current.row.CodiceSconto1 = 0
                 DocumentoTBindingSource.Current.row.CodiceSconto2 = 0
                 DocumentoTBindingSource.Current.row.CodiceSconto3 = 0
@@ -198,7 +201,8 @@ Partial Public Class viewDocumento
             ' confirmation before the line is added.
             If taglieResult.Rows(0).Item("qta") > 0 OrElse frmMsgBox.MostraMessaggio("Attenzione riga con nessuna quantità, Continuare?", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si) Then
 
-                DocumentoDBindingSource.AddNew()
+                ' The new line becomes the current one, which the lines below fill in.
+                DocumentoDBindingSource.Position = DocumentoDBindingSource.IndexOf(DocumentoDBindingSource.AddNew())
 
                 Dim row As ContactNetDS.DocumentoDRow
 

@@ -28,6 +28,7 @@ Partial Public Class viewDocumento
                 Dim TagliaColoreTA As New ContactNetDSTableAdapters.DocumentoD_TagliaColoreTableAdapter
                 dettaglioRow = documentiEvasiDS.DocumentoD_TagliaColore.FindByNumeroDocumentoTRiga(dataRow("numeroDocumentoT"), dataRow("riga"))
                 If dettaglioRow Is Nothing Then
+                    TagliaColoreTA.ClearBeforeFill = False
                     TagliaColoreTA.FillByPK(documentiEvasiDS.DocumentoD_TagliaColore, dataRow("numeroDocumentoT"), dataRow("riga"))
                     dettaglioRow = documentiEvasiDS.DocumentoD_TagliaColore.FindByNumeroDocumentoTRiga(dataRow("numeroDocumentoT"), dataRow("riga"))
                 End If
@@ -140,7 +141,8 @@ Partial Public Class viewDocumento
         If Not DocumentoTaglia Is Nothing AndAlso _
             DocumentoTaglia.Rows.Count > 0 AndAlso _
             DocumentoTaglia.Rows(0)("qta") > 0 Then
-            DocumentoDBindingSource.AddNew()
+            ' The new line becomes the current one, which the lines below fill in.
+            DocumentoDBindingSource.Position = DocumentoDBindingSource.IndexOf(DocumentoDBindingSource.AddNew())
             Dim row As ContactNetDS.DocumentoDRow = DocumentoDBindingSource.Current.row
             row.ID = Guid.NewGuid
             row.NumeroDocumentoT = NumeroDocumentoTTextBox.Text

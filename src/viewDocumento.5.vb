@@ -130,7 +130,7 @@ Partial Public Class viewDocumento
             ' address is copied and the data is saved.
             Me.DocumentoTBindingSource.EndEdit()
             Me.DocumentoDBindingSource.EndEdit()
-            Me.Validate()
+            Me.ValidateChildren()
             ' The delivery fields are copied only when a site is selected; otherwise the document
             ' keeps whatever delivery data it already has.
             If Me.mccSpedizione.SelectedItem Is Nothing = False Then
@@ -357,7 +357,7 @@ Partial Public Class viewDocumento
     ''' The chosen shipping site's fields go into the document header, as salva does.
     ''' </summary>
     Private Sub mccSpedizione_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mccSpedizione.ValueChanged
-        If Me.mccSpedizione.SelectedItem Is Nothing OrElse Me.DocumentoTBindingSource.Current Is Nothing Then
+        If Not TypeOf Me.mccSpedizione.SelectedItem Is DataRowView OrElse Me.DocumentoTBindingSource.Current Is Nothing Then
             Exit Sub
         End If
         Dim sede As DataRow = Me.mccSpedizione.SelectedItem.row

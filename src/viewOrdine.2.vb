@@ -67,7 +67,7 @@ Partial Public Class viewOrdine
             ' Pushes pending edits from the bound controls into the rows before saving.
             Me.OrdineTBindingSource.EndEdit()
             Me.OrdineDBindingSource.EndEdit()
-            Me.Validate()
+            Me.ValidateChildren()
             OrdineManager.salva(Me.ContactNetDS.OrdineT, Me.ContactNetDS.OrdineD, Me.ContactNetDS.OrdineD_TagliaColore)
             ' Accepted only after a successful save, so after an error a new save retries them.
             Me.ContactNetDS.AcceptChanges()
@@ -323,8 +323,9 @@ Partial Public Class viewOrdine
         ' A line is added only when the dialog returns rows and the first one has a positive
         ' quantity. Otherwise nothing changes.
         If Not taglieColorete Is Nothing AndAlso taglieColorete.Rows.Count > 0 AndAlso taglieColorete.Rows(0).Item("qta") > 0 Then
-            OrdineDBindingSource.AddNew()
-            Dim rigaOrdine As ContactNetDS.OrdineDRow = OrdineDBindingSource.Current.row
+            ' The new line is taken from AddNew itself: Mono leaves Current on the first line.
+            Dim nuovaRiga As DataRowView = OrdineDBindingSource.AddNew()
+            Dim rigaOrdine As ContactNetDS.OrdineDRow = nuovaRiga.Row
             rigaOrdine.ID = Guid.NewGuid
             rigaOrdine.NumeroOrdineT = NumeroOrdineTTextBox.Text
             rigaOrdine.Riga = rigaMax + 10
@@ -337,6 +338,7 @@ Partial Public Class viewOrdine
             rigaOrdine.GroupIns = 0
             rigaOrdine.UserIns = frmMain.utenteCorrente.Nome
             rigaOrdine.DtaIns = Now
+            nuovaRiga.EndEdit()
             aggiornaRigaDaTaglie(rigaOrdine, taglieColorete)
 
         End If

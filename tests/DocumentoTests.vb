@@ -114,6 +114,28 @@ Namespace ContactNet.Tests
         End Sub
 
         <Fact>
+        Public Sub Fattura_DueRigheAperteDiUnaBolla_DueRigheEEntrambeEvase()
+            Dim ordine As String = Nothing, articolo As String = Nothing
+            Dim fattura As String = Scenario("FAT", ordine, articolo), bolla As String = Chiave()
+            Esegui("INSERT INTO DocumentoT (NumeroDocumentoT, Tipo, IDAnagrafica) SELECT @p0, 'VIS', IDAnagrafica FROM DocumentoT WHERE NumeroDocumentoT = @p1", bolla, fattura)
+            For riga As Integer = 10 To 20 Step 10
+                Esegui("INSERT INTO DocumentoD (ID, NumeroDocumentoT, Riga, CodiceArticolo, LineaArticolo, DescrizioneArticolo, Qta, ValoreLordo, GroupIns, UserIns, DtaIns) VALUES (@p0, @p1, @p2, @p3, 'L1', 'Scarpa', 2, 20, 0, 'test', @p4)", Guid.NewGuid, bolla, riga, articolo, Now)
+                Esegui("INSERT INTO DocumentoD_TagliaColore (ID, NumeroDocumentoT, Riga, Sequenza, Colore, Qta, Qta1, QtaFattura1, Prezzo1, DtaIns) VALUES (@p0, @p1, @p2, 10, '01', 2, 2, 2, 10, @p3)", Guid.NewGuid, bolla, riga, Now)
+            Next
+            Dim view As viewDocumento = ApriDocumento(fattura)
+            Dim aperte As ContactNetDS = Membro(view, "documentiEvasiDS")
+            For Each r As DataRow In aperte.DocumentoD.Select("NumeroDocumentoT = '" & bolla & "'", "Riga")
+                ConfermaTaglie()
+                view.aggiungiRigaInevasa(r)
+            Next
+            Assert.True(view.salva())
+
+            ' Each taken line is a line of its own, and each origin line keeps what was taken from it.
+            Assert.Equal(2, CInt(Esegui("SELECT COUNT(*) FROM DocumentoD WHERE NumeroDocumentoT = @p0 AND NumeroTOrigine = @p1", fattura, bolla)))
+            Assert.Equal(4, CInt(Esegui("SELECT SUM(QtaEvasa1) FROM DocumentoD_TagliaColore WHERE NumeroDocumentoT = @p0", bolla)))
+        End Sub
+
+        <Fact>
         Public Sub Stampa_ScriveIlFileAS400EImpostaLoStato()
             Esegui("INSERT INTO Desvar (ID, Chiave, Sequenza, Codice, Descrizione, DtaIns) VALUES (@p0, 'STATO_DOCUMENTO', 1, 'S', 'STAMPATO', @p1)", Guid.NewGuid, Now)
             Esegui("INSERT INTO Desvar (ID, Chiave, Sequenza, Codice, Descrizione, DtaIns) VALUES (@p0, 'STATO_DOCUMENTO', 2, 'I', 'INVIATO/AS400', @p1)", Guid.NewGuid, Now)

@@ -26,7 +26,8 @@ if [ -z "${DISPLAY:-}" ]; then
 fi
 
 OUT=tests/bin/Debug/net48
-RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+PACKAGES=$(dotnet nuget locals global-packages -l | sed -E 's/^global-packages: //')
+RUNNER="${PACKAGES%/}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 (cd "$OUT" && mono "$RUNNER" ContactNet.Tests.dll -noappdomain -parallel none) | tee tests/bin/results.txt
 status=${PIPESTATUS[0]}
 line=$(grep -E "Total: [0-9]+" tests/bin/results.txt | tail -1)

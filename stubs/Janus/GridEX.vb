@@ -67,6 +67,9 @@ Namespace Janus.Windows.GridEX
         Private mSelectionMode As SelectionMode = SelectionMode.SingleSelection
         Private mRowHeaders As InheritableBoolean = InheritableBoolean.Default
         Private mGroupByBoxVisible As Boolean = True
+        ''' <summary>An edit started by a mouse press waits one double-click time, so a double-click still raises DoubleClick.</summary>
+        Private WithEvents mEditTimer As New System.Windows.Forms.Timer
+        Private mEditByTimer As Boolean
 
         Public Event CellUpdated As EventHandler(Of ColumnActionEventArgs)
         Public Event RecordAdded As EventHandler
@@ -869,7 +872,21 @@ Namespace Janus.Windows.GridEX
                 e.Cancel = True
             ElseIf r Is Nothing AndAlso mAllowAddNew <> InheritableBoolean.True Then
                 e.Cancel = True
+            ElseIf Control.MouseButtons <> MouseButtons.None AndAlso Not mEditByTimer Then
+                e.Cancel = True
+                mEditTimer.Interval = SystemInformation.DoubleClickTime
+                mEditTimer.Start()
             End If
+        End Sub
+
+        Private Sub mEditTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mEditTimer.Tick
+            mEditTimer.Stop()
+            mEditByTimer = True
+            Try
+                mView.BeginEdit(True)
+            Finally
+                mEditByTimer = False
+            End Try
         End Sub
 
         Private Function ColumnAt(ByVal index As Integer) As GridEXColumn
@@ -1057,6 +1074,7 @@ Namespace Janus.Windows.GridEX
         End Sub
 
         Private Sub mView_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mView.CellDoubleClick
+            mEditTimer.Stop()
             Dim r As GridEXRow = RowAt(e.RowIndex)
             If r Is Nothing OrElse r.RowType <> RowType.Record Then Return
             mCurrent = r

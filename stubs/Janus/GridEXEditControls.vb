@@ -169,6 +169,7 @@ Namespace Janus.Windows.GridEX.EditControls
 
         Private mPendingValue As Object
         Private mSelecting As Boolean
+        Private mFilling As Boolean
 
         Public Event ValueChanged As EventHandler
 
@@ -177,6 +178,23 @@ Namespace Janus.Windows.GridEX.EditControls
         End Sub
 
         Public Property DesignTimeLayout() As GridEXLayout
+
+        ' Binding a list selects its first row; that is no choice of the user, so it raises no
+        ' ValueChanged and is undone.
+        Public Shadows Property DataSource() As Object
+            Get
+                Return MyBase.DataSource
+            End Get
+            Set(ByVal value As Object)
+                mFilling = True
+                Try
+                    MyBase.DataSource = value
+                Finally
+                    mFilling = False
+                End Try
+                ListFilled()
+            End Set
+        End Property
 
         Public Property Value() As Object
             Get
@@ -246,7 +264,7 @@ Namespace Janus.Windows.GridEX.EditControls
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            OnValueChanged(EventArgs.Empty)
+            If Not mFilling Then OnValueChanged(EventArgs.Empty)
         End Sub
 
         Protected Overridable Sub OnValueChanged(ByVal e As EventArgs)
