@@ -7,7 +7,7 @@ Partial Public Class viewOrdine
     Function getLayoutPath() As String
         ' There is one layout file per form, placed next to the executable and named after the
         ' form's Name.
-        Return My.Application.Info.DirectoryPath & "\" & Me.Name & "PanelLayout.xml"
+        Return Path.Combine(My.Application.Info.DirectoryPath, Me.Name & "PanelLayout.xml")
     End Function
 
     Sub stampa(ByVal tipo As String)
