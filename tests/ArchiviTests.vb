@@ -324,13 +324,16 @@ Namespace ContactNet.Tests
 
         <Fact>
         Public Sub UpdateData_AggiungeAggiornaETogliLaRigaDellOrdine()
+            Dim stagionale As String = Chiave()
+            Esegui("INSERT INTO OrdineT (NumeroOrdineT, Data, AnnoStagione, IDAnagrafica) VALUES (@p0, @p1, '2030/PE', @p2)", stagionale, Now, Cliente())
             Dim numero As String = Chiave()
-            Esegui("INSERT INTO OrdineT (NumeroOrdineT, Data, AnnoStagione, IDAnagrafica, Agente) VALUES (@p0, @p1, '2030/PE', @p2, 'Rossi')", numero, Now, Cliente())
             Dim vista As viewArchivioOrdini = Apri(Of viewArchivioOrdini)()
+            Esegui("INSERT INTO OrdineT (NumeroOrdineT, Data, AnnoStagione, IDAnagrafica, Agente) VALUES (@p0, @p1, '2030/PE', @p2, 'Rossi')", numero, Now, Cliente())
             Try
                 Dim righe As BindingSource = CType(Griglia(vista).DataSource, BindingSource)
                 Dim riga As Func(Of DataRowView) = Function() righe.Cast(Of DataRowView)().FirstOrDefault(Function(r) CStr(r("NumeroOrdineT")) = numero)
                 Assert.Null(riga())
+                Assert.True(righe.Cast(Of DataRowView)().Any(Function(r) CStr(r("NumeroOrdineT")) = stagionale))
 
                 vista.updateData(numero)
                 Assert.Equal("Rossi", riga.Invoke().Item("Agente"))

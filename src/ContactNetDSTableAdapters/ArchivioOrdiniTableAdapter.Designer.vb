@@ -201,7 +201,7 @@ Namespace ContactNet.ContactNetDSTableAdapters
                 "Sped, OrdineT.Provincia_Sped, OrdineT.Note, OrdineT.NoteSede, OrdineT.NoteMagazz"& _ 
                 "ino, OrdineT.GroupIns, OrdineT.UserIns, OrdineT.DtaIns, OrdineT.GroupMod, Ordine"& _ 
                 "T.UserMod, OrdineT.DtaMod FROM dbo.OrdineT LEFT OUTER JOIN dbo.Anagrafica ON Ord"& _ 
-                "ineT.IDAnagrafica = Anagrafica.ID WHERE (OrdineT.AnnoStagione = '/CAMP')"
+                "ineT.IDAnagrafica = Anagrafica.ID"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
