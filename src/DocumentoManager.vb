@@ -142,27 +142,18 @@ Namespace ContactNet
 
                 ' Deleted size/colour lines and lines go first, then the header, then the new and
                 ' changed lines and size/colour lines.
-                Dim tcCancellate As DataTable = documentoTC.GetChanges(DataRowState.Deleted)
-                If Not tcCancellate Is Nothing Then documentoTCTA.Update(CType(tcCancellate, ContactNetDS.DocumentoD_TagliaColoreDataTable))
-                Dim dCancellate As DataTable = documentoD.GetChanges(DataRowState.Deleted)
-                If Not dCancellate Is Nothing Then documentoDTA.Update(CType(dCancellate, ContactNetDS.DocumentoDDataTable))
-                Dim tModificate As DataTable = documentoT.GetChanges()
-                If Not tModificate Is Nothing Then documentoTTA.Update(CType(tModificate, ContactNetDS.DocumentoTDataTable))
-                Dim dModificate As DataTable = documentoD.GetChanges(DataRowState.Added Or DataRowState.Modified)
-                If Not dModificate Is Nothing Then documentoDTA.Update(CType(dModificate, ContactNetDS.DocumentoDDataTable))
-                Dim tcModificate As DataTable = documentoTC.GetChanges(DataRowState.Added Or DataRowState.Modified)
-                If Not tcModificate Is Nothing Then documentoTCTA.Update(CType(tcModificate, ContactNetDS.DocumentoD_TagliaColoreDataTable))
+                Dim tutte As DataRowState = DataRowState.Added Or DataRowState.Modified Or DataRowState.Deleted
+                TableAdapterHelper.UpdateChanges(documentoTCTA, documentoTC, DataRowState.Deleted)
+                TableAdapterHelper.UpdateChanges(documentoDTA, documentoD, DataRowState.Deleted)
+                TableAdapterHelper.UpdateChanges(documentoTTA, documentoT, tutte)
+                TableAdapterHelper.UpdateChanges(documentoDTA, documentoD, DataRowState.Added Or DataRowState.Modified)
+                TableAdapterHelper.UpdateChanges(documentoTCTA, documentoTC, DataRowState.Added Or DataRowState.Modified)
 
                 If Not documentiOrigine Is Nothing Then
-                    Dim origine As DataTable
-                    origine = documentiOrigine.OrdineD.GetChanges()
-                    If Not origine Is Nothing Then ordineDTA.Update(CType(origine, ContactNetDS.OrdineDDataTable))
-                    origine = documentiOrigine.OrdineD_TagliaColore.GetChanges()
-                    If Not origine Is Nothing Then ordineTCTA.Update(CType(origine, ContactNetDS.OrdineD_TagliaColoreDataTable))
-                    origine = documentiOrigine.DocumentoD.GetChanges()
-                    If Not origine Is Nothing Then documentoDTA.Update(CType(origine, ContactNetDS.DocumentoDDataTable))
-                    origine = documentiOrigine.DocumentoD_TagliaColore.GetChanges()
-                    If Not origine Is Nothing Then documentoTCTA.Update(CType(origine, ContactNetDS.DocumentoD_TagliaColoreDataTable))
+                    TableAdapterHelper.UpdateChanges(ordineDTA, documentiOrigine.OrdineD, tutte)
+                    TableAdapterHelper.UpdateChanges(ordineTCTA, documentiOrigine.OrdineD_TagliaColore, tutte)
+                    TableAdapterHelper.UpdateChanges(documentoDTA, documentiOrigine.DocumentoD, tutte)
+                    TableAdapterHelper.UpdateChanges(documentoTCTA, documentiOrigine.DocumentoD_TagliaColore, tutte)
                 End If
 
                 tran.Commit()

@@ -61,13 +61,13 @@ Namespace ContactNet
                 TableAdapterHelper.SetTransaction(ordineDTA, tran)
                 TableAdapterHelper.SetTransaction(tagliaColoreTA, tran)
 
-                aggiorna(tagliaColoreTA, ordineDTagliaColore, DataRowState.Deleted)
-                aggiorna(ordineDTA, ordineD, DataRowState.Deleted)
-                aggiorna(ordineTTA, ordineT, DataRowState.Deleted)
+                TableAdapterHelper.UpdateChanges(tagliaColoreTA, ordineDTagliaColore, DataRowState.Deleted)
+                TableAdapterHelper.UpdateChanges(ordineDTA, ordineD, DataRowState.Deleted)
+                TableAdapterHelper.UpdateChanges(ordineTTA, ordineT, DataRowState.Deleted)
 
-                aggiorna(ordineTTA, ordineT, DataRowState.Added Or DataRowState.Modified)
-                aggiorna(ordineDTA, ordineD, DataRowState.Added Or DataRowState.Modified)
-                aggiorna(tagliaColoreTA, ordineDTagliaColore, DataRowState.Added Or DataRowState.Modified)
+                TableAdapterHelper.UpdateChanges(ordineTTA, ordineT, DataRowState.Added Or DataRowState.Modified)
+                TableAdapterHelper.UpdateChanges(ordineDTA, ordineD, DataRowState.Added Or DataRowState.Modified)
+                TableAdapterHelper.UpdateChanges(tagliaColoreTA, ordineDTagliaColore, DataRowState.Added Or DataRowState.Modified)
 
                 tran.Commit()
             Catch ex As Exception
@@ -76,17 +76,6 @@ Namespace ContactNet
             Finally
                 con.Close()
             End Try
-        End Sub
-
-        ''' <summary>
-        ''' Writes a copy of the rows in the given state, so the caller's rows keep their changes
-        ''' until the whole save has been committed.
-        ''' </summary>
-        Private Shared Sub aggiorna(ByVal tableAdapter As Object, ByVal tabella As DataTable, ByVal stato As DataRowState)
-            Dim modifiche As DataTable = tabella.GetChanges(stato)
-            If Not modifiche Is Nothing Then
-                tableAdapter.Update(modifiche)
-            End If
         End Sub
 
     End Class

@@ -63,6 +63,17 @@ Public Class TableAdapterHelper
         SetConnection(MyTableAdapter, MyTransaction.Connection)
     End Sub
 
+    ''' <summary>
+    ''' Writes a copy of the table's rows in the given states through the adapter, so the table
+    ''' keeps its changes until the caller accepts them after the whole save.
+    ''' </summary>
+    Public Shared Sub UpdateChanges(ByVal MyTableAdapter As Object, ByVal MyTable As DataTable, ByVal MyRowState As DataRowState)
+        Dim MyChanges As DataTable = MyTable.GetChanges(MyRowState)
+        If Not MyChanges Is Nothing Then
+            MyTableAdapter.Update(MyChanges)
+        End If
+    End Sub
+
     Private Shared Function GetConnection(ByVal MyTableAdapter As Object) As System.Data.SqlClient.SqlConnection
         Dim MyTypeOf As Type = MyTableAdapter.GetType()
         Dim MyConnectionPropertyInfo As PropertyInfo = MyTypeOf.GetProperty("Connection", BindingFlags.Instance Or BindingFlags.NonPublic)
