@@ -4,6 +4,26 @@ Namespace ContactNet
 Public Class GridUtil
 
     ''' <summary>
+    ''' The value a grid filter compares the column with (searched through the filter's nested
+    ''' conditions); "" when the column is not filtered.
+    ''' </summary>
+    Public Shared Function valoreFiltro(ByVal filtro As GridEXFilterCondition, ByVal colonna As String) As String
+        If filtro Is Nothing Then
+            Return ""
+        End If
+        If Not filtro.Column Is Nothing AndAlso String.Compare(filtro.Column.Key, colonna, True) = 0 Then
+            Return Convert.ToString(filtro.Value1)
+        End If
+        For Each condizione As GridEXFilterCondition In filtro.Conditions
+            Dim valore As String = valoreFiltro(condizione, colonna)
+            If valore <> "" Then
+                Return valore
+            End If
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
     ''' Turns the column into a combo filled from Desvar rows for chiave: the stored value is "tag"
     ''' and the text shown is "descrizione". With no rows the column is left unchanged. colonna must
     ''' be a key in the root table.

@@ -33,6 +33,22 @@ Public Class viewBase
         control.DataBindings.Add(propertyName, dataSource, dataMember)
     End Sub
 
+    ''' <summary>
+    ''' Copies a customer's shipping site into the *_Sped fields of an order or document header.
+    ''' The site code is kept from its seventh character onward; for "ABCDEF123" this stores
+    ''' "123".
+    ''' </summary>
+    Protected Shared Sub copiaSpedizione(ByVal sede As DataRow, ByVal testata As DataRow)
+        testata("ID_Sped") = sede("ID").ToString
+        testata("Codice_Sped") = Mid(sede("Codice"), 7)
+        testata("RagioneSociale_Sped") = sede("RagioneSociale")
+        testata("RagioneSociale2_Sped") = sede("RagioneSociale2")
+        testata("Indirizzo_Sped") = sede("Indirizzo")
+        testata("Cap_Sped") = sede("Cap")
+        testata("Localita_Sped") = sede("Localita")
+        testata("Provincia_Sped") = sede("Provincia")
+    End Sub
+
     Protected parametri As Hashtable
     Protected bResetSettings As Boolean = False
 

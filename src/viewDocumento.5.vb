@@ -134,16 +134,7 @@ Partial Public Class viewDocumento
             ' The delivery fields are copied only when a site is selected; otherwise the document
             ' keeps whatever delivery data it already has.
             If Me.mccSpedizione.SelectedItem Is Nothing = False Then
-                Me.DocumentoTBindingSource.Current.row.item("ID_Sped") = Me.mccSpedizione.SelectedItem.row.item("ID")
-                ' Keeps the code from its seventh character onward; for "ABCDEF123" this stores
-                ' "123".
-                Me.DocumentoTBindingSource.Current.row.item("Codice_Sped") = Mid(Me.mccSpedizione.SelectedItem.row.item("Codice"), 7)
-                Me.DocumentoTBindingSource.Current.row.item("RagioneSociale_Sped") = Me.mccSpedizione.SelectedItem.row.item("RagioneSociale")
-                Me.DocumentoTBindingSource.Current.row.item("RagioneSociale2_Sped") = Me.mccSpedizione.SelectedItem.row.item("RagioneSociale2")
-                Me.DocumentoTBindingSource.Current.row.item("Indirizzo_Sped") = Me.mccSpedizione.SelectedItem.row.item("Indirizzo")
-                Me.DocumentoTBindingSource.Current.row.item("Cap_Sped") = Me.mccSpedizione.SelectedItem.row.item("Cap")
-                Me.DocumentoTBindingSource.Current.row.item("Localita_Sped") = Me.mccSpedizione.SelectedItem.row.item("Localita")
-                Me.DocumentoTBindingSource.Current.row.item("Provincia_Sped") = Me.mccSpedizione.SelectedItem.row.item("Provincia")
+                copiaSpedizione(Me.mccSpedizione.SelectedItem.row, Me.DocumentoTBindingSource.Current.row)
             End If
 
 
@@ -326,8 +317,8 @@ Partial Public Class viewDocumento
         End If
         Try
             bLoadListino = True
-            Dim codice As String = valoreFiltro(GridEXListino.RootTable.FilterApplied, "Codice")
-            Dim descrizione As String = valoreFiltro(GridEXListino.RootTable.FilterApplied, "Descrizione")
+            Dim codice As String = GridUtil.valoreFiltro(GridEXListino.RootTable.FilterApplied, "Codice")
+            Dim descrizione As String = GridUtil.valoreFiltro(GridEXListino.RootTable.FilterApplied, "Descrizione")
             ArticoloManager.findByCodiceDescrizioneCampionario(Me.ContactNetDS.Articoli_Campionario, "%" & codice & "%", "%" & descrizione & "%")
             grigliaListinoBindindSource.ResetBindings(False)
         Finally
@@ -336,40 +327,13 @@ Partial Public Class viewDocumento
     End Sub
 
     ''' <summary>
-    ''' The value the filter compares the column with; empty when the column is not filtered.
-    ''' </summary>
-    Private Function valoreFiltro(ByVal filtro As Janus.Windows.GridEX.GridEXFilterCondition, ByVal colonna As String) As String
-        If filtro Is Nothing Then
-            Return ""
-        End If
-        If Not filtro.Column Is Nothing AndAlso String.Compare(filtro.Column.Key, colonna, True) = 0 Then
-            Return Convert.ToString(filtro.Value1)
-        End If
-        For Each condizione As Janus.Windows.GridEX.GridEXFilterCondition In filtro.Conditions
-            If valoreFiltro(condizione, colonna) <> "" Then
-                Return valoreFiltro(condizione, colonna)
-            End If
-        Next
-        Return ""
-    End Function
-
-    ''' <summary>
     ''' The chosen shipping site's fields go into the document header, as salva does.
     ''' </summary>
     Private Sub mccSpedizione_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mccSpedizione.ValueChanged
         If Not TypeOf Me.mccSpedizione.SelectedItem Is DataRowView OrElse Me.DocumentoTBindingSource.Current Is Nothing Then
             Exit Sub
         End If
-        Dim sede As DataRow = Me.mccSpedizione.SelectedItem.row
-        Dim documento As DataRow = Me.DocumentoTBindingSource.Current.row
-        documento("ID_Sped") = sede("ID").ToString
-        documento("Codice_Sped") = Mid(sede("Codice"), 7)
-        documento("RagioneSociale_Sped") = sede("RagioneSociale")
-        documento("RagioneSociale2_Sped") = sede("RagioneSociale2")
-        documento("Indirizzo_Sped") = sede("Indirizzo")
-        documento("Cap_Sped") = sede("Cap")
-        documento("Localita_Sped") = sede("Localita")
-        documento("Provincia_Sped") = sede("Provincia")
+        copiaSpedizione(Me.mccSpedizione.SelectedItem.row, Me.DocumentoTBindingSource.Current.row)
     End Sub
 End Class
 End Namespace

@@ -122,9 +122,7 @@ Partial Public Class viewOrdine
             End If
 
             risposta = Nothing
-            bLoadSpedizione = True
             mccSpedizione.DataSource = AnagraficaManager.getSediAnagrafica(anagraficaRow("ID").ToString)
-            bLoadSpedizione = False
             OrdineTBindingSource.ResetBindings(False)
             AnagraficaBindingSource.ResetBindings(False)
         End If
@@ -222,21 +220,11 @@ Partial Public Class viewOrdine
     End Sub
 
     ''' <summary>
-    ''' The chosen shipping site (a row of the customer's sites) is copied into the order header;
-    ''' skipped while settaCampiAnagrafica is loading the sites.
+    ''' The chosen shipping site (a row of the customer's sites) is copied into the order header.
     ''' </summary>
     Private Sub mccSpedizione_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mccSpedizione.ValueChanged
-        If Not bLoadSpedizione AndAlso TypeOf Me.mccSpedizione.SelectedItem Is DataRowView AndAlso Not Me.OrdineTBindingSource.Current Is Nothing Then
-            Dim sede As DataRow = Me.mccSpedizione.SelectedItem.row
-            Me.OrdineTBindingSource.Current.row.item("ID_Sped") = sede.Item("ID").ToString
-            ' The site code is stored from its seventh character onward, as the documents do.
-            Me.OrdineTBindingSource.Current.row.item("Codice_Sped") = Mid(sede.Item("Codice"), 7)
-            Me.OrdineTBindingSource.Current.row.item("RagioneSociale_Sped") = sede.Item("RagioneSociale")
-            Me.OrdineTBindingSource.Current.row.item("RagioneSociale2_Sped") = sede.Item("RagioneSociale2")
-            Me.OrdineTBindingSource.Current.row.item("Indirizzo_Sped") = sede.Item("Indirizzo")
-            Me.OrdineTBindingSource.Current.row.item("Cap_Sped") = sede.Item("Cap")
-            Me.OrdineTBindingSource.Current.row.item("Localita_Sped") = sede.Item("Localita")
-            Me.OrdineTBindingSource.Current.row.item("Provincia_Sped") = sede.Item("Provincia")
+        If TypeOf Me.mccSpedizione.SelectedItem Is DataRowView AndAlso Not Me.OrdineTBindingSource.Current Is Nothing Then
+            copiaSpedizione(Me.mccSpedizione.SelectedItem.row, Me.OrdineTBindingSource.Current.row)
         End If
     End Sub
 
@@ -302,8 +290,8 @@ Partial Public Class viewOrdine
     ''' </summary>
     Private Sub GridEXListino_FilterApplied(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXListino.FilterApplied
         If AnnoStagioneEditBox.Text = "/CAMP" Then
-            Dim codice As String = valoreFiltro(GridEXListino.RootTable.FilterApplied, "Codice")
-            Dim descrizione As String = valoreFiltro(GridEXListino.RootTable.FilterApplied, "Descrizione")
+            Dim codice As String = GridUtil.valoreFiltro(GridEXListino.RootTable.FilterApplied, "Codice")
+            Dim descrizione As String = GridUtil.valoreFiltro(GridEXListino.RootTable.FilterApplied, "Descrizione")
             bLoadListino = True
             Try
                 ArticoloManager.findByCodiceDescrizioneCampionario(Me.ContactNetDS.Articoli_Campionario, "%" & codice & "%", "%" & descrizione & "%")
@@ -312,28 +300,6 @@ Partial Public Class viewOrdine
             End Try
         End If
     End Sub
-
-    ''' <summary>
-    ''' The value typed for a column in the grid's filter, or "".
-    ''' </summary>
-    Private Function valoreFiltro(ByVal filtro As GridEXFilterCondition, ByVal colonna As String) As String
-        If filtro Is Nothing Then
-            Return ""
-        End If
-        If Not filtro.Column Is Nothing Then
-            If String.Compare(filtro.Column.Key, colonna, True) = 0 Then
-                Return "" & filtro.Value1
-            End If
-            Return ""
-        End If
-        For Each condizione As GridEXFilterCondition In filtro.Conditions
-            Dim valore As String = valoreFiltro(condizione, colonna)
-            If valore <> "" Then
-                Return valore
-            End If
-        Next
-        Return ""
-    End Function
 
     ''' <summary>
     ''' Totals are recomputed after rows are removed from the grid.

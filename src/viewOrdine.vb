@@ -31,7 +31,6 @@ Partial Public Class viewOrdine
     ''' </summary>
     Private grigliaListinoBindindSource As New BindingSource
     Private bLoadListino As Boolean = False 'Indica che il caricamento in griglia listino è completato (sul SelectionChanged dell'articolo)
-    Private bLoadSpedizione As Boolean = False 'Indica che le sedi del cliente si stanno caricando (sul ValueChanged della sede)
     ''' <summary>
     ''' One dialog instance is built with the view and reused for the view's lifetime instead of
     ''' being created per use.
