@@ -28,6 +28,18 @@ Namespace ContactNet
             Return anno.Descrizione + "/" + stagione.Codice
         End Function
 
+        ''' <summary>
+        ''' The season field as the season dialogs store it: seasons R, S and CAMP are stored
+        ''' without a year, e.g. "/S"; any other season gets the chosen year in front, e.g.
+        ''' "2009/E".
+        ''' </summary>
+        Public Shared Function componiAnnoStagione(ByVal anno As String, ByVal stagione As String) As String
+            If stagione = "R" Or stagione = "S" Or stagione = "CAMP" Then
+                Return "/" & stagione
+            End If
+            Return anno & "/" & stagione
+        End Function
+
         Public Shared Function getAnnoStagione() As ContactNetDS.DesvarDataTable
             Dim tab As New ContactNetDS.DesvarDataTable
             desVarTA.FillByChiaveAndTag(tab, "ANNO")

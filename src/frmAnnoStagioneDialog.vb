@@ -35,12 +35,7 @@ Public Class frmAnnoStagioneDialog
             frmMsgBox.MostraMessaggio("Selezionare una stagione per poter continuare", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
             Return
         End If
-        ' Same format as the customer and season dialog.
-        If cmbStagione.SelectedValue = "R" Or cmbStagione.SelectedValue = "S" Or cmbStagione.SelectedValue = "CAMP" Then
-            annoStagione = "/" & cmbStagione.SelectedValue
-        Else
-            annoStagione = cmbAnno.SelectedValue & "/" & cmbStagione.SelectedValue
-        End If
+        annoStagione = DescrizioneVarieManager.componiAnnoStagione(cmbAnno.SelectedValue, cmbStagione.SelectedValue)
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

@@ -17,13 +17,7 @@ Public Class frmDialogSceltaClienteStagione
         If cmbStagione.SelectedValue <> "" Then
             Me.DialogResult = Windows.Forms.DialogResult.OK
             ris.cliente = gridScelta.CurrentRow.DataRow.row
-            ' Codes R, S and CAMP are stored without a year, e.g. "/S"; other codes get the chosen
-            ' year and a slash in front.
-            If cmbStagione.SelectedValue = "R" Or cmbStagione.SelectedValue = "S" Or cmbStagione.SelectedValue = "CAMP" Then
-                ris.stagione = "/" & cmbStagione.SelectedValue
-            Else
-                ris.stagione = cmbAnno.SelectedValue & "/" & cmbStagione.SelectedValue
-            End If
+            ris.stagione = DescrizioneVarieManager.componiAnnoStagione(cmbAnno.SelectedValue, cmbStagione.SelectedValue)
             Me.Close()
         Else
             frmMsgBox.MostraMessaggio("Selezionare una stagione per poter continuare", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
