@@ -58,6 +58,7 @@ Public Class frmMain
                 Case "rcmdOrdini"
                     objCurrentView.LoadObjectView("ContactNet.viewArchivioOrdini", params)
                 Case "rcmdBolle"
+                    params.Add("Stato", "ARCHIVIATO")
                     objCurrentView.LoadObjectView("ContactNet.viewArchivioDocumentiBol", params)
                 Case "rcmdFatture"
                     objCurrentView.LoadObjectView("ContactNet.viewArchivioDocumentiFat", params)

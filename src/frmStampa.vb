@@ -15,8 +15,8 @@ Public Class frmStampa
     Private pagina As Integer
 
     ' Columns of the lines table: caption and share of the page width.
-    Private intestazioni() As String = {"Riga", "Articolo", "Descrizione", "Qta", "Prezzo", "Valore netto"}
-    Private larghezze() As Single = {0.07, 0.18, 0.39, 0.1, 0.13, 0.13}
+    Private intestazioni() As String = {"Riga", "Articolo", "Descrizione", "Qta", "Valore lordo"}
+    Private larghezze() As Single = {0.07, 0.18, 0.47, 0.12, 0.16}
 
     ''' <summary>
     ''' Shows the preview of the order params("numero"); tipo names the printed document.
@@ -98,7 +98,7 @@ Public Class frmStampa
             While rigaCorrente < righe.Length AndAlso y + h <= area.Bottom
                 Dim r As DataRow = righe(rigaCorrente)
                 disegnaRiga(g, f, area, y, New String() {testo(r, "Riga"), testo(r, "CodiceArticolo"), testo(r, "DescrizioneArticolo"), _
-                                                         testo(r, "Qta", "0.##"), testo(r, "Prezzo", "N2"), testo(r, "ValoreNetto", "N2")})
+                                                         testo(r, "Qta", "0.##"), testo(r, "ValoreLordo", "N2")})
                 y += h
                 rigaCorrente += 1
             End While

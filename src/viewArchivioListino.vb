@@ -24,7 +24,10 @@ Public Class viewArchivioListino
     End Sub
 
     Private Sub GridEX1_RecordAdded(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridEX1.RecordAdded
-
+        ' A new row gets the key and the insertion date, which no user types.
+        Dim riga As DataRowView = Me.GridEX1.CurrentRow.DataRow
+        riga("ID") = Guid.NewGuid
+        riga("DtaIns") = Now
     End Sub
 End Class
 End Namespace

@@ -69,8 +69,8 @@ Public Class viewBase
         Return Me.GetType.FullName & ".xml"
     End Function
     Public Sub resetSettings()
-        ' Kill raises an error when the file is missing, skipping the reopen.
-        Kill(getSettingFileName())
+        ' File.Delete passes over a layout that was never saved.
+        IO.File.Delete(getSettingFileName())
         Me.bResetSettings = True
         frmMain.objCurrentView.LoadObjectView(Me.GetType.FullName, Me.parametri)
     End Sub

@@ -26,13 +26,16 @@ Partial Public Class viewDocumento
             If ris AndAlso Me.salva Then
 
                 ' Only VIS goes as a delivery note and becomes STAMPATO; every other code, FAT
-                ' included, is sent as an invoice and becomes INVIATO/AS400.
+                ' included, is sent as an invoice and becomes INVIATO/AS400. The status is written
+                ' at once, so it stays even when the editor is closed without saving.
                 If tipoDocumentoRow.Codice = "VIS" Then
                     DocumentoManager.sendAS400Bolla(NumeroDocumentoTTextBox.Text)
                     cmbStato.SelectedValue = "STAMPATO"
+                    DocumentoTTableAdapter.UpdateStato("STAMPATO", NumeroDocumentoTTextBox.Text)
                 Else
                     DocumentoManager.sendAS400Fattura(NumeroDocumentoTTextBox.Text)
                     cmbStato.SelectedValue = "INVIATO/AS400"
+                    DocumentoTTableAdapter.UpdateStato("INVIATO/AS400", NumeroDocumentoTTextBox.Text)
 
 
                 End If

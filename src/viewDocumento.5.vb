@@ -90,7 +90,11 @@ Partial Public Class viewDocumento
     End Sub
 
     Private Sub GridEXRigheOrdine_RecordsDeleted(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXRigheDocumento.RecordsDeleted
-        ' Totals are recomputed after rows are removed from the grid.
+        ' A deleted line's size/colour rows go with it, so the save deletes them too; then the
+        ' totals are recomputed.
+        For Each rigaTaglia As ContactNetDS.DocumentoD_TagliaColoreRow In Me.ContactNetDS.DocumentoD_TagliaColore.Select()
+            If rigaTaglia.DocumentoDRowParent Is Nothing Then rigaTaglia.Delete()
+        Next
         calcolaTotaliDocumento()
     End Sub
 

@@ -251,6 +251,9 @@ Partial Public Class viewOrdine
         'cerca nuova data consegna
 
         If AnnoStagioneEditBox.Text <> "" Then
+            ' The picked date goes into the row now: the binding writes it only on validation, and
+            ' the reset below would put the old one back.
+            OrdineTBindingSource.Current.row.item("Data") = DataDateTimePicker.Value
             Dim nuovaDataConsegna As Date = OrdineManager.ValidaDataConsegna(Me.DataDateTimePicker.Value, Split(AnnoStagioneEditBox.Text, "/")(1))
 
             ' The delivery date only ever moves later. If the new date is not later, the header

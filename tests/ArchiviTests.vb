@@ -323,6 +323,43 @@ Namespace ContactNet.Tests
         End Sub
 
         <Fact>
+        Public Sub Bolle_DallaFinestraPrincipaleSenzaLeArchiviate()
+            Dim id As Guid = Cliente()
+            Dim aperta As String = Chiave(), archiviata As String = Chiave()
+            Esegui("INSERT INTO DocumentoT (NumeroDocumentoT, Data, Tipo, IDAnagrafica, Stato) VALUES (@p0, @p1, 'VIS', @p2, 'APERTO')", aperta, Now, id)
+            Esegui("INSERT INTO DocumentoT (NumeroDocumentoT, Data, Tipo, IDAnagrafica, Stato) VALUES (@p0, @p1, 'VIS', @p2, 'ARCHIVIATO')", archiviata, Now, id)
+            Dim bolle As ContactNetDS.ArchivioDocumentiDataTable = CType(Membro(Comando("rcmdBolle"), "ContactNetDS"), ContactNetDS).ArchivioDocumenti
+            Assert.NotNull(bolle.FindByNumeroDocumentoT(aperta))
+            Assert.Null(bolle.FindByNumeroDocumentoT(archiviata))
+        End Sub
+
+        <Fact>
+        Public Sub RipristinaVista_SenzaLayoutSalvatoRicaricaLArchivio()
+            Dim vista As viewBase = Comando("rcmdFatture")
+            IO.File.Delete(vista.getSettingFileName())
+            Griglia(vista).RootTable.Columns("Stato").Visible = False
+            vista.resetSettings()
+            Dim nuova As viewBase = Principale().objCurrentView.myView
+            Assert.IsType(Of viewArchivioDocumentiFat)(nuova)
+            Assert.NotSame(vista, nuova)
+            Assert.True(Griglia(nuova).RootTable.Columns("Stato").Visible)
+        End Sub
+
+        <Fact>
+        Public Sub Listino_UnaRigaAggiuntaNellaGrigliaVaNelDatabase()
+            Dim vista As viewBaseArchivio = Comando("rcmdListino")
+            Dim tabella As DataGridView = Griglia(vista).Controls.OfType(Of DataGridView)().First()
+            Dim articolo As String = Chiave()
+            Dim riga As DataGridViewRow = tabella.Rows(tabella.Rows.Add())
+            For Each campo As String() In {({"AnnoStagione", "2030/PE"}), ({"CodiceListino", "EUI"}), ({"Linea", "L1"}), ({"CodiceArticolo", articolo}), _
+                                          ({"PrezzoFascia1", "10"}), ({"PrezzoFascia2", "20"}), ({"PrezzoFascia3", "30"})}
+                riga.Cells(campo(0)).Value = campo(1)
+            Next
+            vista.salva()
+            Assert.Equal(20.0, CDbl(Esegui("SELECT PrezzoFascia2 FROM Ar_Listini_tmp WHERE CodiceArticolo = @p0", articolo)))
+        End Sub
+
+        <Fact>
         Public Sub UpdateData_AggiungeAggiornaETogliLaRigaDellOrdine()
             Dim stagionale As String = Chiave()
             Esegui("INSERT INTO OrdineT (NumeroOrdineT, Data, AnnoStagione, IDAnagrafica) VALUES (@p0, @p1, '2030/PE', @p2)", stagionale, Now, Cliente())

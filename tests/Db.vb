@@ -1,9 +1,12 @@
+Imports System.Linq
 Imports System.Reflection
+Imports System.Windows.Forms
 
 Namespace ContactNet.Tests
     ''' <summary>
     ''' What the tests share: the SQL Server stand-in that the program talks to, rows seeded through
-    ''' parameters @p0, @p1, …, keys no other test uses, and the views' Friend designer fields.
+    ''' parameters @p0, @p1, …, keys no other test uses, the views' Friend designer fields, the main
+    ''' window and the keys a user presses.
     ''' </summary>
     Friend Module Db
 
@@ -29,6 +32,38 @@ Namespace ContactNet.Tests
             If p IsNot Nothing Then Return p.GetValue(oggetto, Nothing)
             Return oggetto.GetType.GetField(nome, flags).GetValue(oggetto)
         End Function
+
+        ''' <summary>The default instance of frmMain, which every screen reads, signed in.</summary>
+        Friend Function Principale() As frmMain
+            Dim progetto As Type = GetType(frmMain).Assembly.GetType("My.MyProject")
+            Dim forms As Object = progetto.GetProperty("Forms", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
+            Dim main As frmMain = forms.GetType.GetProperty("frmMain").GetValue(forms, Nothing)
+            main.utenteCorrente = fendalia.common.CurrentUser.GetInstance(True)
+            Return main
+        End Function
+
+        ''' <summary>Clicks a command of the main window's ribbon; returns the screen it loaded.</summary>
+        Friend Function Comando(ByVal nome As String) As viewBase
+            Dim main As frmMain = Principale()
+            Dim ribbon As Object = Membro(main, "Ribbon1")
+            ribbon.GetType.GetMethod("OnCommandClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ribbon, {Membro(main, nome)})
+            Return main.objCurrentView.myView
+        End Function
+
+        ''' <summary>Clicks the last record of a grid of the program and presses Del, as the user does.</summary>
+        Friend Sub PremiCanc(ByVal griglia As Control)
+            Dim tabella As DataGridView = griglia.Controls.OfType(Of DataGridView)().First()
+            Dim riga As DataGridViewRow = tabella.Rows.Cast(Of DataGridViewRow)().Last(Function(r) TypeOf r.Tag Is Janus.Windows.GridEX.GridEXRow)
+            tabella.CurrentCell = riga.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+            GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tabella, {New KeyEventArgs(Keys.Delete)})
+        End Sub
+
+        ''' <summary>After one of two lines was deleted and saved: one line left, and size/colour rows of that line only.</summary>
+        Friend Sub RestaUnaRigaConLeSueTaglie(ByVal righe As String, ByVal chiave As String, ByVal numero As String)
+            Dim filtro As String = " WHERE " & chiave & " = @p0"
+            Assert.Equal(1, CInt(Esegui("SELECT COUNT(*) FROM " & righe & filtro, numero)))
+            Assert.Equal(CInt(Esegui("SELECT Riga FROM " & righe & filtro, numero)), CInt(Esegui("SELECT SUM(Riga) FROM " & righe & "_TagliaColore" & filtro, numero)))
+        End Sub
 
     End Module
 End Namespace

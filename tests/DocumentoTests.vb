@@ -61,10 +61,7 @@ Namespace ContactNet.Tests
         ''' document.
         ''' </summary>
         Private Shared Function ApriDocumento(ByVal numero As String) As viewDocumento
-            Dim progetto As Type = GetType(DocumentoManager).Assembly.GetType("My.MyProject")
-            Dim forms As Object = progetto.GetProperty("Forms", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
-            Dim main As frmMain = forms.GetType.GetProperty("frmMain").GetValue(forms, Nothing)
-            main.utenteCorrente = fendalia.common.CurrentUser.GetInstance(True)
+            Principale()
             Dim view As New viewDocumento
             Dim finestra As New Form
             finestra.Controls.Add(view)
@@ -154,11 +151,27 @@ Namespace ContactNet.Tests
             Assert.Equal({"D", articolo}, {righe(1).Split(vbTab)(0), righe(1).Split(vbTab)(11)})
             Assert.Equal(2, righe.Length)
             Assert.Equal("STAMPATO", CType(Membro(view, "cmbStato"), ComboBox).SelectedValue)
+            Assert.Equal("STAMPATO", Esegui("SELECT Stato FROM DocumentoT WHERE NumeroDocumentoT = @p0", bolla))
 
             view = ApriDocumento(fattura)
             Assert.True(view.stampa())
             Assert.True(File.Exists(Path.Combine("AS400", "FATTURA_" & fattura & ".txt")))
             Assert.Equal("INVIATO/AS400", CType(Membro(view, "cmbStato"), ComboBox).SelectedValue)
+            Assert.Equal("INVIATO/AS400", Esegui("SELECT Stato FROM DocumentoT WHERE NumeroDocumentoT = @p0", fattura))
+        End Sub
+
+        <Fact>
+        Public Sub RigaCancellata_LeSueTaglieLascianoIlDatabase()
+            Dim ordine As String = Nothing, articolo As String = Nothing
+            Dim numero As String = Scenario("VIS", ordine, articolo)
+            For riga As Integer = 10 To 20 Step 10
+                Esegui("INSERT INTO DocumentoD (ID, NumeroDocumentoT, Riga, CodiceArticolo, Qta, QtaFattura, ValoreLordo, GroupIns, UserIns, DtaIns) VALUES (@p0, @p1, @p2, @p3, 2, 2, 20, 0, 'test', @p4)", Guid.NewGuid, numero, riga, articolo, Now)
+                Esegui("INSERT INTO DocumentoD_TagliaColore (ID, NumeroDocumentoT, Riga, Sequenza, Colore, Qta, Qta1, DtaIns) VALUES (@p0, @p1, @p2, 10, '01', 2, 2, @p3)", Guid.NewGuid, numero, riga, Now)
+            Next
+            Dim view As viewDocumento = ApriDocumento(numero)
+            PremiCanc(Membro(view, "GridEXRigheDocumento"))
+            Assert.True(view.salva())
+            RestaUnaRigaConLeSueTaglie("DocumentoD", "NumeroDocumentoT", numero)
         End Sub
 
         <Fact>

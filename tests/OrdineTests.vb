@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 
 Namespace ContactNet.Tests
@@ -11,16 +10,8 @@ Namespace ContactNet.Tests
 
 
 
-        ''' <summary>The views read the signed-in user from the default instance of frmMain.</summary>
-        Private Shared Sub Accedi()
-            Dim progetto As Type = GetType(viewOrdine).Assembly.GetType("My.MyProject")
-            Dim forms As Object = progetto.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing, Nothing)
-            Dim principale As frmMain = forms.GetType().GetProperty("frmMain").GetValue(forms, Nothing)
-            principale.utenteCorrente = fendalia.common.CurrentUser.GetInstance(True)
-        End Sub
-
         Private Shared Function ApriOrdine(ByVal numero As String) As viewOrdine
-            Accedi()
+            Principale()
             Dim finestra As New Form
             Dim vista As New viewOrdine
             finestra.Controls.Add(vista)
@@ -75,6 +66,47 @@ Namespace ContactNet.Tests
             Assert.True(vista.aggiornaRigaDaTaglie(riga, taglie))
             Return vista
         End Function
+
+        ''' <summary>
+        ''' A saved order of season 2030/PE dated 14/12/2030, delivery on the 15th, with lines 10 and
+        ''' 20 of one size/colour row each.
+        ''' </summary>
+        Private Shared Function OrdineStagionale() As String
+            Dim cliente As Guid = Guid.NewGuid, numero As String = Chiave()
+            Esegui("INSERT INTO Anagrafica (ID, Codice, RagioneSociale, Stato, IDListino, Corriere, Causale, Profilo, GroupIns, UserIns, DtaIns) VALUES (@p0, @p1, 'Cliente', 'ATTIVO', 'EUI', '', '', '', 0, 'test', @p2)", cliente, Chiave(), Now)
+            Esegui("INSERT INTO OrdineT (NumeroOrdineT, Data, AnnoStagione, IDAnagrafica, DataConsegna) VALUES (@p0, @p1, '2030/PE', @p2, @p3)", numero, #12/14/2030#, cliente, #12/15/2030#)
+            For riga As Integer = 10 To 20 Step 10
+                Esegui("INSERT INTO OrdineD (ID, NumeroOrdineT, Riga, CodiceArticolo, LineaArticolo, DescrizioneArticolo, Qta, ValoreLordo, UserIns, DtaIns) VALUES (@p0, @p1, @p2, 'A1', 'L1', 'Scarpa', 5, 50, 'test', @p3)", Guid.NewGuid, numero, riga, Now)
+                Esegui("INSERT INTO OrdineD_TagliaColore (ID, NumeroOrdineT, Riga, Sequenza, Colore, Qta, Qta1, DtaIns) VALUES (@p0, @p1, @p2, 10, '01', 5, 5, @p3)", Guid.NewGuid, numero, riga, Now)
+            Next
+            Return numero
+        End Function
+
+        <Fact>
+        Public Sub DateScelte_ConsegnaDeiCombiEDataDellOrdineSalvateERilette()
+            Dim numero As String = OrdineStagionale()
+            Dim vista As viewOrdine = ApriOrdine(numero)
+            ' Dates that move no delivery earlier than the one shown, so no message is shown.
+            CType(Membro(vista, "DataDateTimePicker"), DateTimePicker).Value = #12/13/2030#
+            CType(Membro(vista, "cmbConsegnaGiorno"), ComboBox).SelectedIndex = 2
+            vista.controllaDataConsegna()
+            Assert.True(vista.salva())
+            Assert.Equal(#12/20/2030#, CDate(Esegui("SELECT DataConsegna FROM OrdineT WHERE NumeroOrdineT = @p0", numero)))
+            Assert.Equal(#12/13/2030#, CDate(Esegui("SELECT Data FROM OrdineT WHERE NumeroOrdineT = @p0", numero)))
+
+            Dim riaperto As viewOrdine = ApriOrdine(numero)
+            Assert.Equal("20", CType(Membro(riaperto, "cmbConsegnaGiorno"), ComboBox).Text)
+            Assert.Equal(#12/13/2030#, CType(Membro(riaperto, "DataDateTimePicker"), DateTimePicker).Value)
+        End Sub
+
+        <Fact>
+        Public Sub RigaCancellata_LeSueTaglieLascianoIlDatabase()
+            Dim numero As String = OrdineStagionale()
+            Dim vista As viewOrdine = ApriOrdine(numero)
+            PremiCanc(Membro(vista, "GridEXRigheOrdine"))
+            Assert.True(vista.salva())
+            RestaUnaRigaConLeSueTaglie("OrdineD", "NumeroOrdineT", numero)
+        End Sub
 
         <Fact>
         Public Sub CalcolaSconto_QuattroScontiInCascata()

@@ -945,7 +945,10 @@ Namespace Janus.Windows.GridEX
             RaiseEvent FilterApplied(Me, EventArgs.Empty)
         End Sub
 
-        ''' <summary>A row the user started in the view's new-record row: adds an item to the source.</summary>
+        ''' <summary>
+        ''' A row the user started in the view's new-record row: adds an item to the source and raises
+        ''' RecordAdded while it is current, before its values are committed.
+        ''' </summary>
         Private Function StartNewRow(ByVal viewIndex As Integer) As GridEXRow
             If mManager Is Nothing Then Return Nothing
             mAdding = True
@@ -962,6 +965,7 @@ Namespace Janus.Windows.GridEX
             mRows.Add(r)
             mNewRow = r
             mCurrent = r
+            RaiseEvent RecordAdded(Me, EventArgs.Empty)
             Return r
         End Function
 
@@ -980,7 +984,6 @@ Namespace Janus.Windows.GridEX
             Finally
                 mAdding = False
             End Try
-            RaiseEvent RecordAdded(Me, EventArgs.Empty)
             RequestRefresh()
         End Sub
 
