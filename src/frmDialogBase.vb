@@ -18,6 +18,16 @@ Public Class frmDialogBase
         MyBase.OnLoad(e)
     End Sub
 
+    ''' <summary>
+    ''' Mono cancels a close when any control of the form fails validation, such as a combo bound
+    ''' to a value its list lacks; the dialogs close as on .NET, which validates only the active
+    ''' control.
+    ''' </summary>
+    Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+        e.Cancel = False
+        MyBase.OnFormClosing(e)
+    End Sub
+
     Public Overridable Sub btOKkClick()
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
