@@ -189,8 +189,8 @@ Partial Public Class viewOrdine
             ' Takes the text after the first "/", so "XX/YY" passes "YY". Text without "/" throws
             ' IndexOutOfRangeException.
             dataValida = OrdineManager.ValidaDataConsegna(DataDateTimePicker.Value, Split(AnnoStagioneEditBox.Text, "/")(1))
-            ' The header holds the date the combos show. An earlier date is replaced with the earliest allowed one, and the combos are set
-            ' again to match.
+            ' The header holds the date the combos show. An earlier date is replaced with the
+            ' earliest allowed one, and the combos are set again to match.
             If dataConsegna < dataValida Then
                 frmMsgBox.MostraMessaggio("Attenzione data consegna non valida! ", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
                 Me.OrdineTBindingSource.Current.Row.item("dataConsegna") = dataValida
@@ -304,10 +304,10 @@ Partial Public Class viewOrdine
     End Sub
 
     ''' <summary>
-    ''' Totals are recomputed after rows are removed from the grid.
+    ''' A deleted line's size/colour rows go with it, so the save deletes them too; then the totals
+    ''' are recomputed.
     ''' </summary>
     Private Sub GridEXRigheOrdine_RecordsDeleted(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXRigheOrdine.RecordsDeleted
-        ' A deleted line's size/colour rows go with it, so the save deletes them too.
         For Each rigaTaglia As ContactNetDS.OrdineD_TagliaColoreRow In Me.ContactNetDS.OrdineD_TagliaColore.Select()
             If rigaTaglia.OrdineDRowParent Is Nothing Then rigaTaglia.Delete()
         Next
