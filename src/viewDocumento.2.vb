@@ -32,13 +32,18 @@ Partial Public Class viewDocumento
                     DocumentoManager.sendAS400Bolla(NumeroDocumentoTTextBox.Text)
                     cmbStato.SelectedValue = "STAMPATO"
                     DocumentoTTableAdapter.UpdateStato("STAMPATO", NumeroDocumentoTTextBox.Text)
+                    DocumentoTBindingSource.Current.row.item("Stato") = "STAMPATO"
                 Else
                     DocumentoManager.sendAS400Fattura(NumeroDocumentoTTextBox.Text)
                     cmbStato.SelectedValue = "INVIATO/AS400"
                     DocumentoTTableAdapter.UpdateStato("INVIATO/AS400", NumeroDocumentoTTextBox.Text)
+                    DocumentoTBindingSource.Current.row.item("Stato") = "INVIATO/AS400"
 
 
                 End If
+                ' The header row takes the written status as its original value too, so a later save
+                ' of this editor still finds its row.
+                DocumentoTBindingSource.Current.row.AcceptChanges()
                 ' True only when the document was saved and sent.
                 bRet = True
 

@@ -265,9 +265,12 @@ Partial Public Class viewOrdine
                 SettaComboConsegna()
                 Dim i As Integer
                 For i = 0 To OrdineDBindingSource.List.Count - 1
-                    ' Every order line gets the header's date as rebuilt from the combos, not the
-                    ' date each line had before.
+                    ' Every order line and its size/colour rows get the header's date as rebuilt from
+                    ' the combos, not the date each line had before.
                     OrdineDBindingSource.Item(i).row.item("dataConsegna") = GetDataConsegna()
+                    For Each rigaTaglia As ContactNetDS.OrdineD_TagliaColoreRow In OrdineDBindingSource.Item(i).row.GetOrdineD_TagliaColoreRows
+                        rigaTaglia.DataConsegna = GetDataConsegna()
+                    Next
                 Next
 
             End If

@@ -52,34 +52,6 @@ Namespace ContactNet.Tests
             cbo.SelectedItem = cbo.Items.OfType(Of GridEXColumn)().First(Function(c) c.Key = colonna)
         End Sub
 
-        ''' <summary>
-        ''' Runs comando, which opens a modal dialog of type T, and drives the dialog with azione as
-        ''' soon as it shows; a failure inside azione closes the dialog and is thrown here.
-        ''' </summary>
-        Private Shared Sub AlDialogo(Of T As Form)(ByVal comando As Action, ByVal azione As Action(Of T))
-            Dim errore As Exception = Nothing
-            Dim visto As Boolean = False
-            Using timer As New Timer
-                timer.Interval = 20
-                AddHandler timer.Tick, Sub()
-                    Dim dlg As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                    If dlg Is Nothing Then Return
-                    timer.Stop()
-                    visto = True
-                    Try
-                        azione(dlg)
-                    Catch ex As Exception
-                        errore = ex
-                        dlg.Close()
-                    End Try
-                End Sub
-                timer.Start()
-                comando()
-            End Using
-            If errore IsNot Nothing Then Throw New Exception(GetType(T).Name, errore)
-            Assert.True(visto)
-        End Sub
-
         <Fact>
         Public Sub OrdinaERaggruppa_IlRiepilogoMostraChiaviEGruppi()
             Dim vista As viewArchivioOrdini = Apri(Of viewArchivioOrdini)()

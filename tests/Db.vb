@@ -6,7 +6,7 @@ Namespace ContactNet.Tests
     ''' <summary>
     ''' What the tests share: the SQL Server stand-in that the program talks to, rows seeded through
     ''' parameters @p0, @p1, …, keys no other test uses, the views' Friend designer fields, the main
-    ''' window and the keys a user presses.
+    ''' window, the keys a user presses and the dialogs he answers.
     ''' </summary>
     Friend Module Db
 
@@ -63,6 +63,33 @@ Namespace ContactNet.Tests
             Dim filtro As String = " WHERE " & chiave & " = @p0"
             Assert.Equal(1, CInt(Esegui("SELECT COUNT(*) FROM " & righe & filtro, numero)))
             Assert.Equal(CInt(Esegui("SELECT Riga FROM " & righe & filtro, numero)), CInt(Esegui("SELECT SUM(Riga) FROM " & righe & "_TagliaColore" & filtro, numero)))
+        End Sub
+
+        ''' <summary>
+        ''' Runs comando, which opens modal dialogs of type T, and drives each with azione as soon as
+        ''' it shows; a failure inside azione closes that dialog and is thrown here.
+        ''' </summary>
+        Friend Sub AlDialogo(Of T As Form)(ByVal comando As Action, ByVal azione As Action(Of T))
+            Dim errore As Exception = Nothing
+            Dim visti As New List(Of T)
+            Using timer As New Timer
+                timer.Interval = 20
+                AddHandler timer.Tick, Sub()
+                    Dim dlg As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso Not visti.Contains(f))
+                    If dlg Is Nothing Then Return
+                    visti.Add(dlg)
+                    Try
+                        azione(dlg)
+                    Catch ex As Exception
+                        errore = ex
+                        dlg.Close()
+                    End Try
+                End Sub
+                timer.Start()
+                comando()
+            End Using
+            If errore IsNot Nothing Then Throw New Exception(GetType(T).Name, errore)
+            Assert.NotEmpty(visti)
         End Sub
 
     End Module

@@ -152,6 +152,14 @@ Namespace ContactNet.Tests
             Assert.Equal(2, righe.Length)
             Assert.Equal("STAMPATO", CType(Membro(view, "cmbStato"), ComboBox).SelectedValue)
             Assert.Equal("STAMPATO", Esegui("SELECT Stato FROM DocumentoT WHERE NumeroDocumentoT = @p0", bolla))
+            ' The same editor still saves and, once the user goes on, sends again.
+            Dim riferimento As String = Chiave()
+            CType(Membro(view, "NumeroRifTextBox"), TextBox).Text = riferimento
+            AlDialogo(Of frmMsgBox)(Sub() Assert.True(view.stampa()), Sub(d)
+                                                                          Assert.Contains("stampato", Membro(d, "lblMessaggio").Text)
+                                                                          d.DialogResult = DialogResult.Yes
+                                                                      End Sub)
+            Assert.Equal("STAMPATO|" & riferimento, Esegui("SELECT Stato + '|' + NumeroRiferimento FROM DocumentoT WHERE NumeroDocumentoT = @p0", bolla))
 
             view = ApriDocumento(fattura)
             Assert.True(view.stampa())

@@ -97,6 +97,12 @@ Namespace ContactNet.Tests
             Dim riaperto As viewOrdine = ApriOrdine(numero)
             Assert.Equal("20", CType(Membro(riaperto, "cmbConsegnaGiorno"), ComboBox).Text)
             Assert.Equal(#12/13/2030#, CType(Membro(riaperto, "DataDateTimePicker"), DateTimePicker).Value)
+
+            ' A later order date moves the delivery, as its message says, of the lines and of their
+            ' size/colour rows, from which an edited line takes its date again.
+            AlDialogo(Of frmMsgBox)(Sub() CType(Membro(riaperto, "DataDateTimePicker"), DateTimePicker).Value = #12/22/2030#, Sub(d) d.DialogResult = DialogResult.Yes)
+            Assert.True(riaperto.salva())
+            Assert.Equal(2, CInt(Esegui("SELECT COUNT(*) FROM OrdineD_TagliaColore WHERE NumeroOrdineT = @p0 AND DataConsegna = @p1", numero, #1/1/2031#)))
         End Sub
 
         <Fact>
