@@ -50,6 +50,8 @@ Namespace Janus.Windows.GridEX
         Private ReadOnly mFilterTexts As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         Private mCurrent As GridEXRow
         Private mNewRow As GridEXRow
+        ''' <summary>Set while Mono ends the edit that started mNewRow: its passing move onto the next new-record row commits nothing.</summary>
+        Private mNewRowEditEnding As Boolean
 
         Private mInit As Integer
         Private mFilling As Integer
@@ -70,6 +72,7 @@ Namespace Janus.Windows.GridEX
         ''' <summary>An edit started by a mouse press waits one double-click time, so a double-click still raises DoubleClick.</summary>
         Private WithEvents mEditTimer As New System.Windows.Forms.Timer
         Private mEditByTimer As Boolean
+        Private mViewHeight As Integer
 
         Public Event CellUpdated As EventHandler(Of ColumnActionEventArgs)
         Public Event RecordAdded As EventHandler
@@ -912,7 +915,15 @@ Namespace Janus.Windows.GridEX
                 End If
                 Dim r As GridEXRow = RowAt(e.RowIndex)
                 If r Is Nothing Then
-                    If mView.Rows(e.RowIndex).IsNewRow OrElse mAllowAddNew <> InheritableBoolean.True Then Return
+                    If mAllowAddNew <> InheritableBoolean.True Then Return
+                    If mView.Rows(e.RowIndex).IsNewRow Then
+                        Dim cell As DataGridViewCell = mView.Rows(e.RowIndex).Cells(e.ColumnIndex)
+                        ' Mono commits the first cell typed into the new-record row while the row is
+                        ' still the new row, whose cells read back empty: the value is the edit's.
+                        If Not cell.IsInEditMode Then Return
+                        value = cell.ParseFormattedValue(cell.EditedFormattedValue, cell.InheritedStyle, Nothing, Nothing)
+                        mNewRowEditEnding = True
+                    End If
                     r = StartNewRow(e.RowIndex)
                     If r Is Nothing Then Return
                 End If
@@ -992,7 +1003,17 @@ Namespace Janus.Windows.GridEX
             mInEvent += 1
             Try
                 Dim r As GridEXRow = RowAt(mView.CurrentCell.RowIndex)
-                If mNewRow IsNot Nothing AndAlso r IsNot mNewRow Then CommitNewRow()
+                If mNewRowEditEnding Then
+                    mNewRowEditEnding = False
+                ElseIf mNewRow IsNot Nothing AndAlso r IsNot mNewRow Then
+                    ' A row that can't be committed shows its error and stays, whether it was left with
+                    ' the mouse or by keyboard, whose key handling Mono doesn't guard.
+                    Try
+                        CommitNewRow()
+                    Catch ex As Exception
+                        Application.OnThreadException(ex)
+                    End Try
+                End If
                 If r IsNot Nothing AndAlso r.RowType = RowType.Record Then
                     mCurrent = r
                     MoveManagerTo(r)
@@ -1000,6 +1021,16 @@ Namespace Janus.Windows.GridEX
             Finally
                 mInEvent -= 1
             End Try
+        End Sub
+
+        ''' <summary>
+        ''' Mono scrolls a view without room for a row past its rows and keeps that position when the
+        ''' view grows, as a collapsed panel's grid does when the panel opens: it is filled anew then.
+        ''' </summary>
+        Private Sub mView_SizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mView.SizeChanged
+            Dim roomForARow As Integer = mView.ColumnHeadersHeight + mView.RowTemplate.Height
+            If mViewHeight < roomForARow AndAlso mView.Height >= roomForARow AndAlso mRows.Count > 0 Then RequestRefresh()
+            mViewHeight = mView.Height
         End Sub
 
         Private Sub mView_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mView.SelectionChanged
