@@ -84,7 +84,7 @@ Partial Public Class viewDocumento
 
                 ' The row was written directly, not through the controls, so the bound controls
                 ' are refreshed here.
-                DocumentoTBindingSource.ResetCurrentItem()
+                DocumentoTBindingSource.ResetBindings(False)
             Else
                 ' With no customer chosen, the open documents grid below is left unfilled.
                 bLoaded = False

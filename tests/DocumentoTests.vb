@@ -111,6 +111,24 @@ Namespace ContactNet.Tests
         End Sub
 
         <Fact>
+        Public Sub NuovaBolla_IlSelettoreELaTestataHannoLaConsegnaValida()
+            Dim cliente As Guid = Guid.NewGuid
+            Esegui("INSERT INTO Anagrafica (ID, Codice, RagioneSociale, Stato, IDListino, Corriere, Profilo, GroupIns, UserIns, DtaIns) VALUES (@p0, @p1, 'Cliente', 'ATTIVO', 'EUI', '', '', 0, 'test', @p2)", cliente, Chiave(), Now)
+            Esegui("INSERT INTO Desvar (ID, Chiave, Sequenza, Descrizione, Tag, DtaIns) VALUES (@p0, 'ANNO', 1, '2030', '2030', @p1)", Guid.NewGuid, Now)
+            Dim view As viewDocumento = Nothing
+            AlDialogo(Of frmDialogSceltaClienteStagione)(Sub() view = Comando("rcmdNuovaBolla"), Sub(d)
+                                                                                                  Dim clienti As DataTable = CType(Membro(d, "gridScelta"), Janus.Windows.GridEX.GridEX).DataSource
+                                                                                                  clienti.DefaultView.RowFilter = "ID = '" & cliente.ToString & "'"
+                                                                                                  Application.DoEvents()
+                                                                                                  CType(Membro(d, "btnOK"), Button).PerformClick()
+                                                                                              End Sub)
+            Dim consegna As Date = OrdineManager.ValidaDataConsegna(Now, "")
+            Assert.Equal(consegna, CType(Membro(view, "dtpConsegna"), DateTimePicker).Value)
+            Assert.True(view.salva())
+            Assert.Equal(consegna, Esegui("SELECT DataConsegna FROM DocumentoT WHERE IDAnagrafica = @p0", cliente))
+        End Sub
+
+        <Fact>
         Public Sub Fattura_DueRigheAperteDiUnaBolla_DueRigheEEntrambeEvase()
             Dim ordine As String = Nothing, articolo As String = Nothing
             Dim fattura As String = Scenario("FAT", ordine, articolo), bolla As String = Chiave()
