@@ -992,6 +992,10 @@ Namespace Janus.Windows.GridEX
                     Dim ed As IEditableObject = TryCast(r.DataRow, IEditableObject)
                     If ed IsNot Nothing Then ed.EndEdit()
                 End If
+            Catch
+                ' A record that can't be committed is still being added.
+                mNewRow = r
+                Throw
             Finally
                 mAdding = False
             End Try
@@ -1006,12 +1010,15 @@ Namespace Janus.Windows.GridEX
                 If mNewRowEditEnding Then
                     mNewRowEditEnding = False
                 ElseIf mNewRow IsNot Nothing AndAlso r IsNot mNewRow Then
-                    ' A row that can't be committed shows its error and stays, whether it was left with
-                    ' the mouse or by keyboard, whose key handling Mono doesn't guard.
+                    ' A row that can't be committed shows its error once and stays current, whether it
+                    ' was left with the mouse or by keyboard, whose key handling Mono doesn't guard;
+                    ' the cursor goes back to it once Mono has ended its move.
                     Try
                         CommitNewRow()
                     Catch ex As Exception
-                        Application.OnThreadException(ex)
+                        mCurrent = mNewRow
+                        BeginInvoke(New Action(Of GridEXRow, Exception)(AddressOf ReturnToNewRow), mNewRow, ex)
+                        Return
                     End Try
                 End If
                 If r IsNot Nothing AndAlso r.RowType = RowType.Record Then
@@ -1021,6 +1028,21 @@ Namespace Janus.Windows.GridEX
             Finally
                 mInEvent -= 1
             End Try
+        End Sub
+
+        Private Sub ReturnToNewRow(ByVal r As GridEXRow, ByVal ex As Exception)
+            If r IsNot mNewRow Then Return
+            mFilling += 1
+            Try
+                Dim col As Integer = FirstVisibleColumnIndex()
+                If mView.CurrentCell IsNot Nothing AndAlso mView.CurrentCell.Visible Then col = mView.CurrentCell.ColumnIndex
+                If col >= 0 AndAlso r.ViewIndex >= 0 AndAlso r.ViewIndex < mView.Rows.Count Then mView.CurrentCell = mView.Rows(r.ViewIndex).Cells(col)
+            Catch
+            Finally
+                mFilling -= 1
+            End Try
+            Application.OnThreadException(ex)
+            mView.Focus()
         End Sub
 
         ''' <summary>
