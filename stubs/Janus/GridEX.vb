@@ -1032,15 +1032,7 @@ Namespace Janus.Windows.GridEX
 
         Private Sub ReturnToNewRow(ByVal r As GridEXRow, ByVal ex As Exception)
             If r IsNot mNewRow Then Return
-            mFilling += 1
-            Try
-                Dim col As Integer = FirstVisibleColumnIndex()
-                If mView.CurrentCell IsNot Nothing AndAlso mView.CurrentCell.Visible Then col = mView.CurrentCell.ColumnIndex
-                If col >= 0 AndAlso r.ViewIndex >= 0 AndAlso r.ViewIndex < mView.Rows.Count Then mView.CurrentCell = mView.Rows(r.ViewIndex).Cells(col)
-            Catch
-            Finally
-                mFilling -= 1
-            End Try
+            SelectItem(r.DataRow, False)
             Application.OnThreadException(ex)
             mView.Focus()
         End Sub
