@@ -406,7 +406,7 @@ Partial Public Class ContactNetDS
                 emptyValue = CType(Nothing,System.Guid)
                 Dim fieldValue As Object
                 fieldValue = Me(Me.tablePackage.IDColumn)
-                If (fieldValue Is Nothing) Then
+                If (fieldValue Is Nothing) OrElse Global.System.Convert.IsDBNull(fieldValue) Then
                     Return emptyValue
                 Else
                     Return CType(fieldValue,System.Guid)
