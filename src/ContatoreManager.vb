@@ -45,7 +45,7 @@ Namespace ContactNet
                 tran.Commit()
 
             Catch ex As Exception
-                tran.Rollback()
+                If tran IsNot Nothing Then tran.Rollback()
                 Throw ex
             Finally
                 con.Close()
