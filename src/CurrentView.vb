@@ -96,6 +96,8 @@ Namespace ContactNet
                 RaiseEvent LoadedObjectView(currObjView)
                 Return True
             Catch ex As Exception
+                myContainer.Visible = True
+                If Not splash.IsDisposed Then splash.Close()
                 Throw New Exception("He he ...", ex)
 
             End Try
