@@ -33,9 +33,9 @@ Public Class SettingsManager
             End If
             dr.Close()
         Catch ex As Exception
-            ' After any failure, including a NULL Valore, an empty string is returned instead of
-            ' sDefault.
+            ' After any failure, including a NULL Valore, sDefault is returned.
             MyLog.SystemError("SettingManager", "Errore readSettings", ex)
+            returnValue = sDefault
         Finally
             conn.Close()
         End Try
