@@ -60,18 +60,11 @@ Public Class CurrentUser
     End Sub
 
     Private Sub New(ByVal Nome As String, ByVal Password As String)
-        If (Nome.ToLower = "<default-user>") And (Password = "<DEFAULT_PASSWORD>") Then
-            mNome = "Default"
-            mDescrizione = "Utente di default."
-            mAutorizzato = True
-            mTipo = TipoUtente.sede
-        Else
-            mNome = ""
-            mDescrizione = ""
-            mTipo = TipoUtente.agente
-            mAutorizzato = False
-            Accedi(Nome, Password)
-        End If
+        mNome = ""
+        mDescrizione = ""
+        mTipo = TipoUtente.agente
+        mAutorizzato = False
+        Accedi(Nome, Password)
     End Sub
 
     Public Sub Nuovo(ByVal Nome As String, ByVal Password As String, ByVal Descrizione As String, ByVal Tipo As TipoUtente)
