@@ -109,6 +109,9 @@ Public Class GesCfgParam
             ' 123.45. Any parse failure gives 0.
             intero = Left(testoTrim, Len(testoTrim) - ndec)
             If IsNumeric(intero) And IsNumeric(decimali) Then
+                If intero.StartsWith("-") Then
+                    Return CDec(CDec(intero) - CDec(decimali) / (10 ^ ndec))
+                End If
                 Return CDec(CDec(intero) + CDec(decimali) / (10 ^ ndec))
             Else
                 Return CDec(0)
