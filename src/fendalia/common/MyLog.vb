@@ -16,9 +16,9 @@ Public Class MyLog
 
     Public Shared Sub SystemDebug(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(SystemConfigurationFile))
-        ' The logger is picked by the current thread's name, so the levels and appenders that
-        ' apply depend on that name.
-        log4net.LogManager.GetLogger(System.Threading.Thread.CurrentThread.Name).Debug(Messaggio, Eccezione)
+        ' The logger is picked by the current thread's name, or by this class's name for a thread
+        ' that has none, so the levels and appenders that apply depend on that name.
+        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Debug(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub SystemInfo(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
@@ -30,17 +30,17 @@ Public Class MyLog
 
     Public Shared Sub SystemWarnig(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(SystemConfigurationFile))
-        log4net.LogManager.GetLogger(System.Threading.Thread.CurrentThread.Name).Warn(Messaggio, Eccezione)
+        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Warn(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub SystemError(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(SystemConfigurationFile))
-        log4net.LogManager.GetLogger(System.Threading.Thread.CurrentThread.Name).Error(Messaggio, Eccezione)
+        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Error(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub SystemFatal(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(SystemConfigurationFile))
-        log4net.LogManager.GetLogger(System.Threading.Thread.CurrentThread.Name).Fatal(Messaggio, Eccezione)
+        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Fatal(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub UserDebug(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
@@ -51,22 +51,22 @@ Public Class MyLog
 
     Public Shared Sub UserInfo(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(UserConfigurationFile))
-        log4net.LogManager.GetLogger(System.Threading.Thread.CurrentThread.Name).Info(Messaggio, Eccezione)
+        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Info(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub UserWarnig(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(UserConfigurationFile))
-        log4net.LogManager.GetLogger(System.Threading.Thread.CurrentThread.Name).Warn(Messaggio, Eccezione)
+        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Warn(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub UserError(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(UserConfigurationFile))
-        log4net.LogManager.GetLogger(System.Threading.Thread.CurrentThread.Name).Error(Messaggio, Eccezione)
+        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Error(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub UserFatal(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(UserConfigurationFile))
-        log4net.LogManager.GetLogger(System.Threading.Thread.CurrentThread.Name).Fatal(Messaggio, Eccezione)
+        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Fatal(Messaggio, Eccezione)
     End Sub
 
 End Class
