@@ -44,7 +44,7 @@ Public Class frmDialogDocumento
                 frmMsgBox.MostraMessaggio("Traferimento dati ad AS400 OK!", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
             End If
         Catch ex As Exception
-
+            frmMsgBox.MostraMessaggio("Errore nel trasferimento dati ad AS400: " & ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
         End Try
     End Sub
 
