@@ -42,7 +42,7 @@ Public Class frmDialogSceltaArticoloOrdine
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Only the current row is checked; other rows may still have no quantity.
-        If Not IsDBNull(gridScelta.CurrentRow.Cells("Qta").Value) Then
+        If Not gridScelta.CurrentRow Is Nothing AndAlso Not IsDBNull(gridScelta.CurrentRow.Cells("Qta").Value) Then
             DialogResult = System.Windows.Forms.DialogResult.OK
             ' Commits any pending cell edit into the table before closing, so the returned table
             ' includes it.
@@ -183,7 +183,7 @@ Public Class frmDialogSceltaArticoloOrdine
                     If Not articoloListino Is Nothing Then
                         ' Appends the band price in parentheses to the size caption; a null band-1
                         ' price shows as 0.
-                        gridScelta.RootTable.Columns("Qta" & i).Caption = gridScelta.RootTable.Columns("Qta" & i).Caption & "  (" & Format(IIf(IsDBNull(articoloListino.PrezzoFascia1), 0, articoloListino.PrezzoFascia1), "Standard") & ")"
+                        gridScelta.RootTable.Columns("Qta" & i).Caption = gridScelta.RootTable.Columns("Qta" & i).Caption & "  (" & Format(IIf(IsDBNull(articoloListino("PrezzoFascia1")), 0, articoloListino("PrezzoFascia1")), "Standard") & ")"
                     End If
                     gridScelta.RootTable.Columns("Qta" & i).CellStyle = gridScelta.FormatStyles("FasciaPrezzo1")
                 End If
