@@ -15,8 +15,12 @@ Public Class frmDialogSceltaClienteStagione
 
         ' An empty code means no season; the dialog stays open after the warning.
         If cmbStagione.SelectedValue <> "" Then
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            If gridScelta.CurrentRow Is Nothing OrElse gridScelta.CurrentRow.DataRow Is Nothing Then
+                frmMsgBox.MostraMessaggio("Selezionare un cliente per poter continuare", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+                Exit Sub
+            End If
             ris.cliente = gridScelta.CurrentRow.DataRow.row
+            Me.DialogResult = Windows.Forms.DialogResult.OK
             ris.stagione = DescrizioneVarieManager.componiAnnoStagione(cmbAnno.SelectedValue, cmbStagione.SelectedValue)
             Me.Close()
         Else
