@@ -90,8 +90,8 @@ Public Class frmViewSummary
   End Sub
 
   Private Sub SetFilterLabel()
-    ' "None" is shown only when no filter condition is set.
-    If mGridEX.RootTable.FilterCondition Is Nothing Then
+    ' "None" is shown only when no filter is applied.
+    If mGridEX.RootTable.FilterApplied Is Nothing Then
       lblFilterBy.Text = "None"
     Else
       lblFilterBy.Text = mGridEX.RootTable.FilterApplied.ToString
@@ -169,6 +169,10 @@ Public Class frmViewSummary
       Using filestream As New FileStream(filename, FileMode.Open)
         mGridEX.LoadLayoutFile(filestream)
       End Using
+      SetFieldsLabel()
+      SetGroupByLabel()
+      SetSortLabel()
+      SetFilterLabel()
     End If
   End Sub
 
