@@ -13,6 +13,7 @@ Public Class viewArchivioOrdini
 
 
     Private Sub GridEX1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEX1.DoubleClick
+        If GridEX1.CurrentRow Is Nothing Then Exit Sub
         Dim h As New Hashtable
         h.Add("numero", GridEX1.CurrentRow.Cells("NumeroOrdineT").Value)
         If DbUtil.noNull(GridEX1.CurrentRow.Cells("tipo").Value, "") = "ORDINE_MODELLO" Then
