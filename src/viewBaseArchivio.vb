@@ -124,9 +124,9 @@ Partial Public Class viewBaseArchivio
             Else
                 ' FileMode.Create truncates an existing file, so each save replaces the whole
                 ' previous layout.
-                Dim stream As FileStream = New FileStream(getSettingFileName(), FileMode.Create)
-                GridEX1.SaveLayoutFile(stream)
-                stream.Close()
+                Using stream As FileStream = New FileStream(getSettingFileName(), FileMode.Create)
+                    GridEX1.SaveLayoutFile(stream)
+                End Using
             End If
 
         Catch ex As Exception
@@ -138,9 +138,9 @@ Partial Public Class viewBaseArchivio
         Try
             ' A missing layout file is ignored and the grid keeps its designer layout. Any other
             ' exception reaches the caller, unlike SaveSettings, which logs its errors.
-            Dim stream As FileStream = New FileStream(getSettingFileName(), FileMode.Open)
-            GridEX1.LoadLayoutFile(stream)
-            stream.Close()
+            Using stream As FileStream = New FileStream(getSettingFileName(), FileMode.Open)
+                GridEX1.LoadLayoutFile(stream)
+            End Using
         Catch ex As FileNotFoundException
         End Try
     End Sub
