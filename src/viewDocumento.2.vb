@@ -82,10 +82,11 @@ Partial Public Class viewDocumento
             GridEXExport.RetrieveStructure()
 
             ' FileMode.Create overwrites any existing file of that name.
-            Dim fs As New FileStream(file, FileMode.Create)
-            GridEXExporter1.Export(fs)
+            Using fs As New FileStream(file, FileMode.Create)
+                GridEXExporter1.Export(fs)
 
-            fs.Close()
+                fs.Close()
+            End Using
 
         Catch ex As Exception
 
@@ -117,11 +118,12 @@ Partial Public Class viewDocumento
     End Function
 
     Public Sub saveLayout()
-        Dim stream As New FileStream(getLayoutPath, FileMode.Create)
+        Using stream As New FileStream(getLayoutPath, FileMode.Create)
 
-        UiPanelManager1.SaveLayoutFile(stream)
+            UiPanelManager1.SaveLayoutFile(stream)
 
-        stream.Close()
+            stream.Close()
+        End Using
 
 
     End Sub
@@ -132,11 +134,12 @@ Partial Public Class viewDocumento
         ' Dir returns an empty string when the file is missing, so the designer layout stays on
         ' first run.
         If Dir(getLayoutPath()) <> "" Then
-            Dim stream As New FileStream(getLayoutPath, FileMode.Open)
-            If Not stream Is Nothing Then
-                UiPanelManager1.LoadLayoutFile(stream)
-                stream.Close()
-            End If
+            Using stream As New FileStream(getLayoutPath, FileMode.Open)
+                If Not stream Is Nothing Then
+                    UiPanelManager1.LoadLayoutFile(stream)
+                    stream.Close()
+                End If
+            End Using
         End If
 
 
