@@ -109,7 +109,7 @@ Partial Public Class viewDocumento
                     dRow("valoreLordo") = prezzo
                 Else
                     If Not frmMsgBox.mostraMessaggio("Attenzione l'articolo selezionato non ha un listino associato continuare?", _
-                                                     frmMsgBox.tipoFinestra.Ok, _
+                                                     frmMsgBox.tipoFinestra.SiNo, _
                                                      frmMsgBox.defaultposition.Si) Then
                         ' Leaves before the row is added or the dialog opens, so nothing changes.
                         Return
