@@ -34,17 +34,18 @@ Partial Public Class viewOrdine
         For Each rowView As DataRowView In OrdineDBindingSource.List
             Dim rigaOrdine As ContactNetDS.OrdineDRow = rowView.Row
             If Not rigaOrdine Is Nothing AndAlso rigaOrdine.GetOrdineD_TagliaColoreRows.Length > 0 Then
-                Dim righaTaglie As ContactNetDS.OrdineD_TagliaColoreRow = rigaOrdine.GetOrdineD_TagliaColoreRows()(0)
-                ' Only the first size/colour row of each order line is doubled; empty (DBNull)
-                ' columns among Qta1 to Qta30 stay empty. For example, Qta3 = 4 becomes 8.
-                For i As Integer = 1 To 30
-                    If Not IsDBNull(righaTaglie.Item("Qta" & i)) Then
-                        righaTaglie.Item("Qta" & i) = righaTaglie.Item("Qta" & i) * 2
-                    End If
+                For Each righaTaglie As ContactNetDS.OrdineD_TagliaColoreRow In rigaOrdine.GetOrdineD_TagliaColoreRows()
+                    ' Every size/colour row of each order line is doubled; empty (DBNull)
+                    ' columns among Qta1 to Qta30 stay empty. For example, Qta3 = 4 becomes 8.
+                    For i As Integer = 1 To 30
+                        If Not IsDBNull(righaTaglie.Item("Qta" & i)) Then
+                            righaTaglie.Item("Qta" & i) = righaTaglie.Item("Qta" & i) * 2
+                        End If
+                    Next
+                    ' The size row's total is doubled separately so it keeps matching the per-size
+                    ' columns it sums.
+                    righaTaglie.Qta *= 2
                 Next
-                ' The size row's total is doubled separately so it keeps matching the per-size
-                ' columns it sums.
-                righaTaglie.Qta *= 2
             End If
 
             rigaOrdine.Qta *= 2
