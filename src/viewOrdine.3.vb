@@ -157,7 +157,8 @@ Partial Public Class viewOrdine
 
             End If
         Catch ex As Exception
-
+            fendalia.common.MyLog.SystemError(Me.GetType.Name, "Errore caricamento listino", ex)
+            frmMsgBox.MostraMessaggio("Errore caricamento listino: " & ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
         Finally
             ' Reset in Finally so the flag is cleared even when loading fails.
             bLoadListino = False
@@ -186,9 +187,11 @@ Partial Public Class viewOrdine
         Dim dataValida As Date
         If AnnoStagioneEditBox.Text <> "/CAMP" Then
             dataConsegna = GetDataConsegna()
-            ' Takes the text after the first "/", so "XX/YY" passes "YY". Text without "/" throws
-            ' IndexOutOfRangeException.
-            dataValida = OrdineManager.ValidaDataConsegna(DataDateTimePicker.Value, Split(AnnoStagioneEditBox.Text, "/")(1))
+            ' Takes the text after the first "/", so "XX/YY" passes "YY". Text without "/" skips
+            ' the check.
+            Dim partiStagione() As String = Split(AnnoStagioneEditBox.Text, "/")
+            If partiStagione.Length < 2 Then Exit Sub
+            dataValida = OrdineManager.ValidaDataConsegna(DataDateTimePicker.Value, partiStagione(1))
             ' The header holds the date the combos show. An earlier date is replaced with the
             ' earliest allowed one, and the combos are set again to match.
             If dataConsegna < dataValida Then
