@@ -24,9 +24,9 @@ Partial Public Class viewOrdine
 
     Sub saveLayout()
         ' FileMode.Create overwrites any earlier layout file.
-        Dim fs As New FileStream(getLayoutPath, FileMode.Create)
-        UiPanelManager1.SaveLayoutFile(fs)
-        fs.Close()
+        Using fs As New FileStream(getLayoutPath, FileMode.Create)
+            UiPanelManager1.SaveLayoutFile(fs)
+        End Using
     End Sub
 
     Function duplica() As Boolean
@@ -54,9 +54,9 @@ Partial Public Class viewOrdine
     End Function
 
     Function exportExcel(ByVal fileName As String) As Boolean
-        Dim fs As New FileStream(fileName, FileMode.Create)
-        GridEXExporter1.Export(fs)
-        fs.Close()
+        Using fs As New FileStream(fileName, FileMode.Create)
+            GridEXExporter1.Export(fs)
+        End Using
     End Function
 
     Public Function getKey() As String
@@ -111,11 +111,11 @@ Partial Public Class viewOrdine
     Sub loadLayout()
         ' Dir returns "" when the file is absent, so the designer layout stays in place.
         If Dir(getLayoutPath) <> "" Then
-            Dim fs As New FileStream(getLayoutPath, FileMode.Open)
-            If Not fs Is Nothing Then
-                UiPanelManager1.LoadLayoutFile(fs)
-                fs.Close()
-            End If
+            Using fs As New FileStream(getLayoutPath, FileMode.Open)
+                If Not fs Is Nothing Then
+                    UiPanelManager1.LoadLayoutFile(fs)
+                End If
+            End Using
         End If
 
     End Sub
