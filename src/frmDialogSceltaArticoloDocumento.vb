@@ -27,7 +27,7 @@ Public Class frmDialogSceltaArticoloDocumento
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         'verifico che almeno una qta sia diversa da null  
-        If Not IsDBNull(gridScelta.CurrentRow.Cells("Qta").Value) Then
+        If Not gridScelta.CurrentRow Is Nothing AndAlso Not IsDBNull(gridScelta.CurrentRow.Cells("Qta").Value) Then
             Me.DialogResult = Windows.Forms.DialogResult.OK
             ' Pending edits are committed here so the rows read after ShowDialog include them.
             DocumentoD_TagliaColoreBindingSource.EndEdit()
@@ -204,7 +204,7 @@ Public Class frmDialogSceltaArticoloDocumento
 
                     'visualizzo il prezzo se esiste
                     If Not articoloListino Is Nothing Then
-                        gridScelta.RootTable.Columns(quantita & i).Caption &= "  (" & Format(IIf(IsDBNull(articoloListino.PrezzoFascia1), 0, articoloListino.PrezzoFascia1), "Standard") & ")"
+                        gridScelta.RootTable.Columns(quantita & i).Caption &= "  (" & Format(IIf(IsDBNull(articoloListino("PrezzoFascia1")), 0, articoloListino("PrezzoFascia1")), "Standard") & ")"
 
                     End If
                     If Not bModificaQtaFattura Then
