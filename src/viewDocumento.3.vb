@@ -180,6 +180,7 @@ Partial Public Class viewDocumento
 
 
     Private Sub GridEXListino_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEXListino.DoubleClick
+        If GridEXListino.CurrentRow Is Nothing Then Exit Sub
         Dim row As DataRow
         row = GridEXListino.CurrentRow.DataRow.row
 

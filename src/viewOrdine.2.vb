@@ -314,6 +314,7 @@ Partial Public Class viewOrdine
     End Function
 
     Private Sub GridEXListino_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridEXListino.DoubleClick
+        If GridEXListino.CurrentRow Is Nothing Then Exit Sub
         Dim rigaListino As DataRow = GridEXListino.CurrentRow.DataRow.row
         aggiungiArticolo(rigaListino.Item("Codice"), rigaListino.Item("linea"))
     End Sub
