@@ -200,7 +200,7 @@ Partial Public Class viewDocumento
         If Not taglieResult Is Nothing AndAlso taglieResult.Rows.Count > 0 Then
             ' Only the first returned row's quantity is checked. A zero quantity needs
             ' confirmation before the line is added.
-            If taglieResult.Rows(0).Item("qta") > 0 OrElse frmMsgBox.MostraMessaggio("Attenzione riga con nessuna quantità, Continuare?", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si) Then
+            If taglieResult.Rows(0).Item("qta") > 0 OrElse frmMsgBox.MostraMessaggio("Attenzione riga con nessuna quantità, Continuare?", frmMsgBox.tipoFinestra.SiNo, frmMsgBox.defaultposition.Si) Then
 
                 ' The new line becomes the current one, which the lines below fill in.
                 DocumentoDBindingSource.Position = DocumentoDBindingSource.IndexOf(DocumentoDBindingSource.AddNew())
