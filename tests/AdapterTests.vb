@@ -135,6 +135,8 @@ Namespace ContactNet.Tests
             Assert.Equal("suo", SettingsManager.ReadSetting(sezione, "k", "x", "mario"))
             Assert.Equal("comune", SettingsManager.ReadSetting(sezione, "k", "x", "anna"))
             Assert.Equal("x", SettingsManager.ReadSetting(sezione, "assente", "x", "mario"))
+            Esegui("INSERT INTO Settings (ID, Utente, Sezione, Chiave, Valore, DtaIns) VALUES (@p0, 'mario', @p1, 'nullo', NULL, @p2)", Guid.NewGuid, sezione, Now)
+            Assert.Equal("x", SettingsManager.ReadSetting(sezione, "nullo", "x", "mario"))
         End Sub
 
     End Class

@@ -28,6 +28,7 @@ Namespace ContactNet.Tests
             Dim g As New GesCfgParam()
             Assert.Equal(123.45D, g.StrToDec("12345", 2))
             Assert.Equal(0.45D, g.StrToDec("45", 2))
+            Assert.Equal(-123.45D, g.StrToDec("-12345", 2))
             Assert.Equal(0D, g.StrToDec("5", 2))
             Assert.Equal(12D, g.StrToDec(" 12 ", 0))
             Assert.Equal(0D, g.StrToDec("1a345", 2))
