@@ -222,7 +222,7 @@ Partial Public Class viewOrdine
         End If
 
     End Sub
-    Private Sub viewOrdine2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub viewOrdine_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetComboValueList(DescrizioneVarieManager.getDescrizioneByChiave("LISTINO"), "Descrizione", "Codice", cmbListino, OrdineTBindingSource, "IDListino")
         SetComboValueList(DescrizioneVarieManager.getDescrizioneByChiave("PAGAMENTO"), "Descrizione", "Codice", cmbPagamento, OrdineTBindingSource, "Pagamento")
         SetComboValueList(DescrizioneVarieManager.getDescrizioneByChiave("PROFILO"), "Descrizione", "Codice", cmbProfilo, AnagraficaBindingSource, "Profilo")
