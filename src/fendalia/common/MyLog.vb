@@ -14,11 +14,17 @@ Public Class MyLog
     Private Const SystemConfigurationFile As String = "ConfigurationFiles/SystemLog4Net.config"
     Private Const UserConfigurationFile As String = "ConfigurationFiles/UserLog4Net.config"
 
+    ''' <summary>
+    ''' The logger named by the current thread's name, or by this class's name for a thread that has
+    ''' none, so the levels and appenders that apply depend on that name.
+    ''' </summary>
+    Private Shared Function LoggerDelThread() As log4net.ILog
+        Return log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName))
+    End Function
+
     Public Shared Sub SystemDebug(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(SystemConfigurationFile))
-        ' The logger is picked by the current thread's name, or by this class's name for a thread
-        ' that has none, so the levels and appenders that apply depend on that name.
-        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Debug(Messaggio, Eccezione)
+        LoggerDelThread().Debug(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub SystemInfo(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
@@ -30,17 +36,17 @@ Public Class MyLog
 
     Public Shared Sub SystemWarnig(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(SystemConfigurationFile))
-        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Warn(Messaggio, Eccezione)
+        LoggerDelThread().Warn(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub SystemError(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(SystemConfigurationFile))
-        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Error(Messaggio, Eccezione)
+        LoggerDelThread().Error(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub SystemFatal(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(SystemConfigurationFile))
-        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Fatal(Messaggio, Eccezione)
+        LoggerDelThread().Fatal(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub UserDebug(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
@@ -51,22 +57,22 @@ Public Class MyLog
 
     Public Shared Sub UserInfo(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(UserConfigurationFile))
-        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Info(Messaggio, Eccezione)
+        LoggerDelThread().Info(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub UserWarnig(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(UserConfigurationFile))
-        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Warn(Messaggio, Eccezione)
+        LoggerDelThread().Warn(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub UserError(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(UserConfigurationFile))
-        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Error(Messaggio, Eccezione)
+        LoggerDelThread().Error(Messaggio, Eccezione)
     End Sub
 
     Public Shared Sub UserFatal(ByVal Chiamante As String, ByVal Messaggio As String, Optional ByVal Eccezione As Exception = Nothing)
         log4net.Config.XmlConfigurator.Configure(New System.IO.FileInfo(UserConfigurationFile))
-        log4net.LogManager.GetLogger(If(System.Threading.Thread.CurrentThread.Name, GetType(MyLog).FullName)).Fatal(Messaggio, Eccezione)
+        LoggerDelThread().Fatal(Messaggio, Eccezione)
     End Sub
 
 End Class
