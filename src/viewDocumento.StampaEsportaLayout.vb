@@ -84,8 +84,6 @@ Partial Public Class viewDocumento
             ' FileMode.Create overwrites any existing file of that name.
             Using fs As New FileStream(file, FileMode.Create)
                 GridEXExporter1.Export(fs)
-
-                fs.Close()
             End Using
 
         Catch ex As Exception
@@ -121,8 +119,6 @@ Partial Public Class viewDocumento
         Using stream As New FileStream(getLayoutPath, FileMode.Create)
 
             UiPanelManager1.SaveLayoutFile(stream)
-
-            stream.Close()
         End Using
 
 
@@ -137,7 +133,6 @@ Partial Public Class viewDocumento
             Using stream As New FileStream(getLayoutPath, FileMode.Open)
                 If Not stream Is Nothing Then
                     UiPanelManager1.LoadLayoutFile(stream)
-                    stream.Close()
                 End If
             End Using
         End If
