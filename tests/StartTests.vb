@@ -13,7 +13,8 @@ Namespace ContactNet.Tests
             Dim nome As String = "U" & Guid.NewGuid.ToString("N").Substring(0, 12)
             Using con As New SqlConnection(Connessione), cmd As New SqlCommand("INSERT INTO Utente (Nome, Password, Descrizione, UserIns, DataIns, Tipo) VALUES (@nome, @password, @descrizione, 'test', @data, @tipo)", con)
                 cmd.Parameters.AddWithValue("@nome", nome)
-                cmd.Parameters.AddWithValue("@password", "segreta")
+                ' The Base64 SHA-1 of "segreta" as UTF-16, as the README's first user.
+                cmd.Parameters.AddWithValue("@password", "IY7yiCuiOsuw4rbOMvVEfp7y5Gk=")
                 cmd.Parameters.AddWithValue("@descrizione", "Agente di prova")
                 cmd.Parameters.AddWithValue("@data", Now)
                 cmd.Parameters.AddWithValue("@tipo", "Agente")
@@ -27,6 +28,13 @@ Namespace ContactNet.Tests
             Assert.Equal(CurrentUser.TipoUtente.agente, utente.Tipo)
             Assert.False(CurrentUser.GetInstance(nome, "sbagliata").Autorizzato)
             Assert.False(CurrentUser.GetInstance("X" & nome, "segreta").Autorizzato)
+
+            ' Passwords set by the program are stored hashed, and sign in.
+            utente.Modifica(nome, nome, "nuova", "Agente di prova", CurrentUser.TipoUtente.agente)
+            utente.Nuovo("N" & nome, "altra", "Altro agente", CurrentUser.TipoUtente.agente)
+            Assert.Equal(0, CInt(Esegui("SELECT COUNT(*) FROM Utente WHERE Password IN ('nuova', 'altra')")))
+            Assert.True(CurrentUser.GetInstance(nome, "nuova").Autorizzato)
+            Assert.True(CurrentUser.GetInstance("N" & nome, "altra").Autorizzato)
         End Sub
 
         <Fact>

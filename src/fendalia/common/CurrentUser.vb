@@ -70,7 +70,7 @@ Public Class CurrentUser
     Public Sub Nuovo(ByVal Nome As String, ByVal Password As String, ByVal Descrizione As String, ByVal Tipo As TipoUtente)
         Dim data As Date? = Nothing
         utenteTA.Insert(Nome:=Nome, _
-            Password:=Password, _
+            Password:=Encrypt(Password), _
             Descrizione:=Descrizione, _
             userIns:=Me.mNome, _
             DataIns:=Now(), _
@@ -89,7 +89,7 @@ Public Class CurrentUser
                         ByVal NuovaDescrizione As String, _
                         ByVal NuovoTipo As TipoUtente)
         utenteTA.UpdateUtente(Nome:=NuovoNome, _
-             Password:=NuovaPassword, _
+             Password:=Encrypt(NuovaPassword), _
              Descrizione:=NuovaDescrizione, _
              tipo:=NuovoTipo.ToString, _
              DataMod:=Now, _
@@ -100,7 +100,7 @@ Public Class CurrentUser
     Public Sub Accedi(ByVal Nome As String, ByVal Password As String)
         Dim test As Integer
         Dim dt As New ContactNetDS.UtenteDataTable
-        test = utenteTA.FillByNomeAndPassword(dt, Nome:=Nome, Password:=Password)
+        test = utenteTA.FillByNomeAndPassword(dt, Nome:=Nome, Password:=Encrypt(Password))
         If test = 0 Then
             mAutorizzato = False
         Else
