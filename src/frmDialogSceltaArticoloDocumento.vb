@@ -252,6 +252,11 @@ Public Class frmDialogSceltaArticoloDocumento
 
         Next
 
+        ' Showing all sizes changes only the columns: the rows, their typed quantities and the
+        ' colour list stay as loaded.
+        If bMostraTutteLeTaglie Then
+            Return
+        End If
 
         Dim IValuelistColore As Janus.Windows.GridEX.GridEXValueListItemCollection
         IValuelistColore = gridScelta.RootTable.Columns("colore").ValueList
@@ -469,7 +474,7 @@ Public Class frmDialogSceltaArticoloDocumento
 
         Select Case e.Command.Key
             Case cmdMostraTutteTaglia.Key
-                ' This rebuilds the grid with sizes 1 to 30 shown.
+                ' This rebuilds the grid's columns with sizes 1 to 30 shown.
                 loadGridTagliaColore(bModificaQtaFattura, qtaarray, True)
 
         End Select

@@ -111,6 +111,23 @@ Namespace ContactNet.Tests
         End Sub
 
         <Fact>
+        Public Sub MostraTutteLeTaglie_TieneLeQuantitaScritteEIColori()
+            Dim ordine As String = Nothing, articolo As String = Nothing
+            Dim view As viewDocumento = ApriDocumento(Scenario("VIS", ordine, articolo))
+            Esegui("INSERT INTO Ar_Colori_Campionario (ID, Linea, CodiceArticolo, CodiceColore, Descrizione, DtaIns) VALUES (@p0, 'L1', @p1, '01', 'Nero', @p2)", Guid.NewGuid, articolo, Now)
+            Dim riga As DataRow = CType(Membro(view, "documentiEvasiDS"), ContactNetDS).OrdineD.Select("NumeroOrdineT = '" & ordine & "'")(0)
+            AlDialogo(Of frmDialogSceltaArticoloDocumento)(Sub() view.aggiungiRigaInevasa(riga), Sub(d)
+                                                                                                 Dim griglia As Janus.Windows.GridEX.GridEX = Membro(d, "gridScelta")
+                                                                                                 Dim comandi As Object = Membro(d, "cmdDialogManager")
+                                                                                                 griglia.CurrentRow.Cells("Qta2").Value = 4
+                                                                                                 comandi.GetType.GetMethod("OnCommandClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(comandi, {Membro(d, "cmdMostraTutteTaglia")})
+                                                                                                 Assert.Equal("4", griglia.CurrentRow.Cells("Qta2").Value.ToString)
+                                                                                                 Assert.Equal(1, griglia.RootTable.Columns("colore").ValueList.Count)
+                                                                                                 d.Close()
+                                                                                             End Sub)
+        End Sub
+
+        <Fact>
         Public Sub NuovaBolla_IlSelettoreELaTestataHannoLaConsegnaValida()
             Dim cliente As Guid = Guid.NewGuid
             Esegui("INSERT INTO Anagrafica (ID, Codice, RagioneSociale, Stato, IDListino, Corriere, Profilo, GroupIns, UserIns, DtaIns) VALUES (@p0, @p1, 'Cliente', 'ATTIVO', 'EUI', '', '', 0, 'test', @p2)", cliente, Chiave(), Now)
