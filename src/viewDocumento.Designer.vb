@@ -765,7 +765,7 @@ Partial Class viewDocumento
         '
         'cmbStatoEvasione
         '
-        Me.cmbStatoEvasione.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocumentoTBindingSource, "Stato", True))
+        Me.cmbStatoEvasione.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DocumentoTBindingSource, "StatoEvasione", True))
         Me.cmbStatoEvasione.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbStatoEvasione.FormattingEnabled = True
         Me.cmbStatoEvasione.Location = New System.Drawing.Point(664, 94)
